@@ -1,0 +1,55 @@
+Partial Class ControlPannel_01_01
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents hsbOP1Scene5 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP1Scene4 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP1Scene3 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP1Scene2 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP1Scene1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gbOP4LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents lblOP4Scene8 As System.Windows.Forms.Label
+    Friend WithEvents lblOP4Scene7 As System.Windows.Forms.Label
+    Friend WithEvents lblOP4Scene6 As System.Windows.Forms.Label
+    Friend WithEvents lblOP4Scene5 As System.Windows.Forms.Label
+    Friend WithEvents lblOP4Scene4 As System.Windows.Forms.Label
+    Friend WithEvents lblOP4Scene3 As System.Windows.Forms.Label
+    Friend WithEvents lblOP4Scene2 As System.Windows.Forms.Label
+    Friend WithEvents lblOP4Scene1 As System.Windows.Forms.Label
+    Friend WithEvents hsbOP4Scene8 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4Scene7 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4Scene6 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4Scene5 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4Scene4 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4Scene3 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4Scene2 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4Scene1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gbOP3LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents lblOP3Scene8 As System.Windows.Forms.Label
+    Friend WithEvents lblOP3Scene7 As System.Windows.Forms.Label
+    Friend WithEvents lblOP3Scene6 As System.Windows.Forms.Label
+    Friend WithEvents lblOP3Scene5 As System.Windows.Forms.Label
+    Friend WithEvents lblOP3Scene4 As System.Windows.Forms.Label
+    Friend WithEvents lblOP3Scene3 As System.Windows.Forms.Label
+    Friend WithEvents lblOP3Scene2 As System.Windows.Forms.Label
+    Friend WithEvents lblOP3Scene1 As System.Windows.Forms.Label
+    Friend WithEvents hsbOP3Scene8 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3Scene7 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3Scene6 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3Scene5 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3Scene4 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3Scene3 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3Scene2 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3Scene1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents gbOP2LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents lblOP2Scene8 As System.Windows.Forms.Label
+    Friend WithEvents lblOP2Scene7 As System.Windows.Forms.Label
+    Friend WithEvents lblOP2Scene6 As System.Windows.Forms.Label
+    Friend WithEvents lblOP2Scene5 As System.Windows.Forms.Label
+    Friend WithEvents lblOP2Scene4 As System.Windows.Forms.Label
+    Friend WithEvents lblOP2Scene3 As System.Windows.Forms.Label
+    Friend WithEvents lblOP2Scene2 As System.Windows.Forms.Label
+    Friend WithEvents lblOP2Scene1 As System.Windows.Forms.Label
+    Friend WithEvents hsbOP2Scene8 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP2Scene7 As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP2Scene6 As System.Windows.Forms.HScrollBar
+End Class

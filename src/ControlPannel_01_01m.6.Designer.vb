@@ -1,0 +1,63 @@
+Partial Class ControlPannel_01_01m
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents rbOP11To10 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents rbOP4Relay As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOP41To10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOP3Relay As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOP31To10 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOP2Relay As System.Windows.Forms.RadioButton
+    Friend WithEvents rbOP21To10 As System.Windows.Forms.RadioButton
+    Friend WithEvents OP1RelaySwitchingPoints As System.Windows.Forms.GroupBox
+    Friend WithEvents vsbOP1RelayOffLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents vsbOP1RelayOnLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents OP4RelaySwitchingPoints As System.Windows.Forms.GroupBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents vsbOP4RelayOffLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents vsbOP4RelayOnLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents OP3RelaySwitchingPoints As System.Windows.Forms.GroupBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents vsbOP3RelayOffLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents vsbOP3RelayOnLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents OP2RelaySwitchingPoints As System.Windows.Forms.GroupBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents vsbOP2RelayOffLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents vsbOP2RelayOnLevel As System.Windows.Forms.VScrollBar
+    Friend WithEvents OP4LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents OP3LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents OP2LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents OP1LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents gbOP1LightLevels As System.Windows.Forms.GroupBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene8 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene7 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene6 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene5 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene4 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene3 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene2 As System.Windows.Forms.Label
+    Friend WithEvents lblOP1Scene1 As System.Windows.Forms.Label
+    Friend WithEvents hsbOP1Scene8 As System.Windows.Forms.HScrollBar
+
+End Class

@@ -1,0 +1,1199 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ControlPannel_02_01
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Relay1BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Relay8BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Relay7BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Relay6BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Relay5BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Relay4BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Relay3BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Relay2BankAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.AllRelaysUseSameBankAddress = New System.Windows.Forms.CheckBox()
+        Me.LCM_Address = New System.Windows.Forms.GroupBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me._8WayTickBox1 = New _8WayTickBox()
+        Me._8WayTickBox4 = New _8WayTickBox()
+        Me._8WayTickBox2 = New _8WayTickBox()
+        Me._8WayTickBox8 = New _8WayTickBox()
+        Me._8WayTickBox7 = New _8WayTickBox()
+        Me._8WayTickBox3 = New _8WayTickBox()
+        Me._8WayTickBox6 = New _8WayTickBox()
+        Me._8WayTickBox5 = New _8WayTickBox()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.Relay8StartupNoData = New _3WayTickBox()
+        Me.Relay7StartupNoData = New _3WayTickBox()
+        Me.Relay6StartupNoData = New _3WayTickBox()
+        Me.Relay5StartupNoData = New _3WayTickBox()
+        Me.Relay4StartupNoData = New _3WayTickBox()
+        Me.Relay3StartupNoData = New _3WayTickBox()
+        Me.Relay2StartupNoData = New _3WayTickBox()
+        Me.Relay1StartupNoData = New _3WayTickBox()
+        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Relay8RunningNoData = New _3WayTickBox()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Relay7RunningNoData = New _3WayTickBox()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Relay6RunningNoData = New _3WayTickBox()
+        Me.Relay5RunningNoData = New _3WayTickBox()
+        Me.Relay4RunningNoData = New _3WayTickBox()
+        Me.Relay3RunningNoData = New _3WayTickBox()
+        Me.Relay2RunningNoData = New _3WayTickBox()
+        Me.Relay1RunningNoData = New _3WayTickBox()
+        Me.LossOfDataAtStartupMatchOutput1 = New System.Windows.Forms.CheckBox()
+        Me.LossOfDataWhenRunningMatchOutput1 = New System.Windows.Forms.CheckBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        CType(Me.Relay1BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Relay8BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Relay7BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Relay6BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Relay5BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Relay4BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Relay3BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Relay2BankAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.LCM_Address.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox3.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Relay1BankAddress
+        '
+        Me.Relay1BankAddress.Location = New System.Drawing.Point(6, 65)
+        Me.Relay1BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay1BankAddress.Name = "Relay1BankAddress"
+        Me.Relay1BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay1BankAddress.TabIndex = 8
+        Me.Relay1BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Relay8BankAddress
+        '
+        Me.Relay8BankAddress.Location = New System.Drawing.Point(6, 268)
+        Me.Relay8BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay8BankAddress.Name = "Relay8BankAddress"
+        Me.Relay8BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay8BankAddress.TabIndex = 10
+        Me.Relay8BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Relay7BankAddress
+        '
+        Me.Relay7BankAddress.Location = New System.Drawing.Point(6, 239)
+        Me.Relay7BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay7BankAddress.Name = "Relay7BankAddress"
+        Me.Relay7BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay7BankAddress.TabIndex = 11
+        Me.Relay7BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Relay6BankAddress
+        '
+        Me.Relay6BankAddress.Location = New System.Drawing.Point(6, 210)
+        Me.Relay6BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay6BankAddress.Name = "Relay6BankAddress"
+        Me.Relay6BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay6BankAddress.TabIndex = 12
+        Me.Relay6BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Relay5BankAddress
+        '
+        Me.Relay5BankAddress.Location = New System.Drawing.Point(6, 181)
+        Me.Relay5BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay5BankAddress.Name = "Relay5BankAddress"
+        Me.Relay5BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay5BankAddress.TabIndex = 13
+        Me.Relay5BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Relay4BankAddress
+        '
+        Me.Relay4BankAddress.Location = New System.Drawing.Point(6, 152)
+        Me.Relay4BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay4BankAddress.Name = "Relay4BankAddress"
+        Me.Relay4BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay4BankAddress.TabIndex = 14
+        Me.Relay4BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Relay3BankAddress
+        '
+        Me.Relay3BankAddress.Location = New System.Drawing.Point(6, 123)
+        Me.Relay3BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay3BankAddress.Name = "Relay3BankAddress"
+        Me.Relay3BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay3BankAddress.TabIndex = 15
+        Me.Relay3BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Relay2BankAddress
+        '
+        Me.Relay2BankAddress.Location = New System.Drawing.Point(6, 94)
+        Me.Relay2BankAddress.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.Relay2BankAddress.Name = "Relay2BankAddress"
+        Me.Relay2BankAddress.Size = New System.Drawing.Size(83, 20)
+        Me.Relay2BankAddress.TabIndex = 16
+        Me.Relay2BankAddress.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.Silver
+        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.ForeColor = System.Drawing.Color.Black
+        Me.Label4.Location = New System.Drawing.Point(201, 60)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(152, 25)
+        Me.Label4.TabIndex = 20
+        Me.Label4.Text = "Relay Address"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.BackColor = System.Drawing.Color.Silver
+        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.Location = New System.Drawing.Point(65, 360)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(56, 16)
+        Me.Label14.TabIndex = 30
+        Me.Label14.Text = "Output 8"
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.BackColor = System.Drawing.Color.Silver
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.Location = New System.Drawing.Point(65, 331)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(56, 16)
+        Me.Label15.TabIndex = 31
+        Me.Label15.Text = "Output 7"
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.BackColor = System.Drawing.Color.Silver
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.Location = New System.Drawing.Point(65, 302)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(56, 16)
+        Me.Label16.TabIndex = 32
+        Me.Label16.Text = "Output 6"
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.BackColor = System.Drawing.Color.Silver
+        Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.Location = New System.Drawing.Point(65, 273)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(56, 16)
+        Me.Label17.TabIndex = 33
+        Me.Label17.Text = "Output 5"
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.BackColor = System.Drawing.Color.Silver
+        Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.Location = New System.Drawing.Point(65, 244)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(56, 16)
+        Me.Label18.TabIndex = 34
+        Me.Label18.Text = "Output 4"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.BackColor = System.Drawing.Color.Silver
+        Me.Label19.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label19.Location = New System.Drawing.Point(65, 215)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(56, 16)
+        Me.Label19.TabIndex = 35
+        Me.Label19.Text = "Output 3"
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.BackColor = System.Drawing.Color.Silver
+        Me.Label20.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label20.Location = New System.Drawing.Point(65, 185)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(56, 16)
+        Me.Label20.TabIndex = 36
+        Me.Label20.Text = "Output 2"
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.BackColor = System.Drawing.Color.Silver
+        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.Location = New System.Drawing.Point(65, 157)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(56, 16)
+        Me.Label21.TabIndex = 37
+        Me.Label21.Text = "Output 1"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.BackColor = System.Drawing.Color.Silver
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.ForeColor = System.Drawing.Color.Black
+        Me.Label9.Location = New System.Drawing.Point(617, 60)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(130, 25)
+        Me.Label9.TabIndex = 56
+        Me.Label9.Text = "Loss of data"
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.BackColor = System.Drawing.Color.Transparent
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.Location = New System.Drawing.Point(70, 16)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(63, 16)
+        Me.Label10.TabIndex = 57
+        Me.Label10.Text = "At startup"
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.BackColor = System.Drawing.Color.Transparent
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.Location = New System.Drawing.Point(48, 16)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(89, 16)
+        Me.Label11.TabIndex = 58
+        Me.Label11.Text = "When running"
+        '
+        'AllRelaysUseSameBankAddress
+        '
+        Me.AllRelaysUseSameBankAddress.AutoSize = True
+        Me.AllRelaysUseSameBankAddress.BackColor = System.Drawing.Color.Silver
+        Me.AllRelaysUseSameBankAddress.Location = New System.Drawing.Point(14, 11)
+        Me.AllRelaysUseSameBankAddress.Name = "AllRelaysUseSameBankAddress"
+        Me.AllRelaysUseSameBankAddress.Size = New System.Drawing.Size(227, 17)
+        Me.AllRelaysUseSameBankAddress.TabIndex = 59
+        Me.AllRelaysUseSameBankAddress.Text = "Force all Relays to use same LCM Address"
+        Me.AllRelaysUseSameBankAddress.UseVisualStyleBackColor = False
+        '
+        'LCM_Address
+        '
+        Me.LCM_Address.BackColor = System.Drawing.Color.Silver
+        Me.LCM_Address.Controls.Add(Me.Label1)
+        Me.LCM_Address.Controls.Add(Me.Relay2BankAddress)
+        Me.LCM_Address.Controls.Add(Me.Relay1BankAddress)
+        Me.LCM_Address.Controls.Add(Me.Relay8BankAddress)
+        Me.LCM_Address.Controls.Add(Me.Relay7BankAddress)
+        Me.LCM_Address.Controls.Add(Me.Relay6BankAddress)
+        Me.LCM_Address.Controls.Add(Me.Relay5BankAddress)
+        Me.LCM_Address.Controls.Add(Me.Relay4BankAddress)
+        Me.LCM_Address.Controls.Add(Me.Relay3BankAddress)
+        Me.LCM_Address.ForeColor = System.Drawing.Color.Black
+        Me.LCM_Address.Location = New System.Drawing.Point(145, 88)
+        Me.LCM_Address.Name = "LCM_Address"
+        Me.LCM_Address.Size = New System.Drawing.Size(97, 302)
+        Me.LCM_Address.TabIndex = 60
+        Me.LCM_Address.TabStop = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(6, 16)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(89, 16)
+        Me.Label1.TabIndex = 61
+        Me.Label1.Text = "LCM Address"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.BackColor = System.Drawing.Color.Silver
+        Me.GroupBox2.Controls.Add(Me.Label6)
+        Me.GroupBox2.Controls.Add(Me.Label25)
+        Me.GroupBox2.Controls.Add(Me.Label26)
+        Me.GroupBox2.Controls.Add(Me.Label27)
+        Me.GroupBox2.Controls.Add(Me.Label28)
+        Me.GroupBox2.Controls.Add(Me.Label29)
+        Me.GroupBox2.Controls.Add(Me.Label30)
+        Me.GroupBox2.Controls.Add(Me.Label31)
+        Me.GroupBox2.Controls.Add(Me.Label24)
+        Me.GroupBox2.Controls.Add(Me.Label23)
+        Me.GroupBox2.Controls.Add(Me.Label22)
+        Me.GroupBox2.Controls.Add(Me.Label13)
+        Me.GroupBox2.Controls.Add(Me.Label12)
+        Me.GroupBox2.Controls.Add(Me.Label8)
+        Me.GroupBox2.Controls.Add(Me.Label7)
+        Me.GroupBox2.Controls.Add(Me.Label5)
+        Me.GroupBox2.Controls.Add(Me.Label2)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox1)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox4)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox2)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox8)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox7)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox3)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox6)
+        Me.GroupBox2.Controls.Add(Me._8WayTickBox5)
+        Me.GroupBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.GroupBox2.Location = New System.Drawing.Point(248, 88)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(199, 302)
+        Me.GroupBox2.TabIndex = 0
+        Me.GroupBox2.TabStop = False
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(165, 286)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(13, 13)
+        Me.Label6.TabIndex = 83
+        Me.Label6.Text = "8"
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Location = New System.Drawing.Point(142, 286)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(13, 13)
+        Me.Label25.TabIndex = 82
+        Me.Label25.Text = "7"
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(119, 286)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(13, 13)
+        Me.Label26.TabIndex = 81
+        Me.Label26.Text = "6"
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(96, 286)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(13, 13)
+        Me.Label27.TabIndex = 80
+        Me.Label27.Text = "5"
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(73, 286)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(13, 13)
+        Me.Label28.TabIndex = 79
+        Me.Label28.Text = "4"
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Location = New System.Drawing.Point(50, 286)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(13, 13)
+        Me.Label29.TabIndex = 78
+        Me.Label29.Text = "3"
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.Location = New System.Drawing.Point(27, 286)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(13, 13)
+        Me.Label30.TabIndex = 77
+        Me.Label30.Text = "2"
+        '
+        'Label31
+        '
+        Me.Label31.AutoSize = True
+        Me.Label31.Location = New System.Drawing.Point(4, 286)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(13, 13)
+        Me.Label31.TabIndex = 76
+        Me.Label31.Text = "1"
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Location = New System.Drawing.Point(165, 44)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(13, 13)
+        Me.Label24.TabIndex = 75
+        Me.Label24.Text = "8"
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Location = New System.Drawing.Point(142, 44)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(13, 13)
+        Me.Label23.TabIndex = 74
+        Me.Label23.Text = "7"
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(119, 44)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(13, 13)
+        Me.Label22.TabIndex = 73
+        Me.Label22.Text = "6"
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(96, 44)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(13, 13)
+        Me.Label13.TabIndex = 72
+        Me.Label13.Text = "5"
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(73, 44)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(13, 13)
+        Me.Label12.TabIndex = 71
+        Me.Label12.Text = "4"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(50, 44)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(13, 13)
+        Me.Label8.TabIndex = 70
+        Me.Label8.Text = "3"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(27, 44)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(13, 13)
+        Me.Label7.TabIndex = 69
+        Me.Label7.Text = "2"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(4, 44)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(13, 13)
+        Me.Label5.TabIndex = 67
+        Me.Label5.Text = "1"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(40, 16)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(95, 16)
+        Me.Label2.TabIndex = 62
+        Me.Label2.Text = "Relay Number"
+        '
+        '_8WayTickBox1
+        '
+        Me._8WayTickBox1.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox1.HideText = True
+        Me._8WayTickBox1.Location = New System.Drawing.Point(4, 65)
+        Me._8WayTickBox1.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox1.Name = "_8WayTickBox1"
+        Me._8WayTickBox1.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox1.Status = 1
+        Me._8WayTickBox1.TabIndex = 0
+        '
+        '_8WayTickBox4
+        '
+        Me._8WayTickBox4.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox4.HideText = True
+        Me._8WayTickBox4.Location = New System.Drawing.Point(4, 152)
+        Me._8WayTickBox4.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox4.Name = "_8WayTickBox4"
+        Me._8WayTickBox4.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox4.Status = 1
+        Me._8WayTickBox4.TabIndex = 3
+        '
+        '_8WayTickBox2
+        '
+        Me._8WayTickBox2.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox2.HideText = True
+        Me._8WayTickBox2.Location = New System.Drawing.Point(4, 94)
+        Me._8WayTickBox2.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox2.Name = "_8WayTickBox2"
+        Me._8WayTickBox2.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox2.Status = 1
+        Me._8WayTickBox2.TabIndex = 1
+        '
+        '_8WayTickBox8
+        '
+        Me._8WayTickBox8.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox8.HideText = True
+        Me._8WayTickBox8.Location = New System.Drawing.Point(5, 268)
+        Me._8WayTickBox8.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox8.Name = "_8WayTickBox8"
+        Me._8WayTickBox8.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox8.Status = 1
+        Me._8WayTickBox8.TabIndex = 7
+        '
+        '_8WayTickBox7
+        '
+        Me._8WayTickBox7.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox7.HideText = True
+        Me._8WayTickBox7.Location = New System.Drawing.Point(5, 239)
+        Me._8WayTickBox7.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox7.Name = "_8WayTickBox7"
+        Me._8WayTickBox7.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox7.Status = 1
+        Me._8WayTickBox7.TabIndex = 6
+        '
+        '_8WayTickBox3
+        '
+        Me._8WayTickBox3.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox3.HideText = True
+        Me._8WayTickBox3.Location = New System.Drawing.Point(4, 123)
+        Me._8WayTickBox3.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox3.Name = "_8WayTickBox3"
+        Me._8WayTickBox3.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox3.Status = 1
+        Me._8WayTickBox3.TabIndex = 2
+        '
+        '_8WayTickBox6
+        '
+        Me._8WayTickBox6.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox6.HideText = True
+        Me._8WayTickBox6.Location = New System.Drawing.Point(4, 210)
+        Me._8WayTickBox6.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox6.Name = "_8WayTickBox6"
+        Me._8WayTickBox6.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox6.Status = 1
+        Me._8WayTickBox6.TabIndex = 5
+        '
+        '_8WayTickBox5
+        '
+        Me._8WayTickBox5.BackColor = System.Drawing.Color.Transparent
+        Me._8WayTickBox5.HideText = True
+        Me._8WayTickBox5.Location = New System.Drawing.Point(4, 181)
+        Me._8WayTickBox5.Margin = New System.Windows.Forms.Padding(6, 8, 6, 8)
+        Me._8WayTickBox5.Name = "_8WayTickBox5"
+        Me._8WayTickBox5.Size = New System.Drawing.Size(177, 19)
+        Me._8WayTickBox5.Status = 1
+        Me._8WayTickBox5.TabIndex = 4
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.BackColor = System.Drawing.Color.Silver
+        Me.GroupBox1.Controls.Add(Me.Label38)
+        Me.GroupBox1.Controls.Add(Me.Label32)
+        Me.GroupBox1.Controls.Add(Me.Label39)
+        Me.GroupBox1.Controls.Add(Me.Label33)
+        Me.GroupBox1.Controls.Add(Me.Label40)
+        Me.GroupBox1.Controls.Add(Me.Label34)
+        Me.GroupBox1.Controls.Add(Me.Relay8StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.Relay7StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.Relay6StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.Relay5StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.Relay4StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.Relay3StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.Relay2StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.Relay1StartupNoData)
+        Me.GroupBox1.Controls.Add(Me.NumericUpDown1)
+        Me.GroupBox1.Controls.Add(Me.Label10)
+        Me.GroupBox1.Location = New System.Drawing.Point(479, 88)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(200, 302)
+        Me.GroupBox1.TabIndex = 61
+        Me.GroupBox1.TabStop = False
+        '
+        'Label38
+        '
+        Me.Label38.AutoSize = True
+        Me.Label38.Location = New System.Drawing.Point(56, 286)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(22, 13)
+        Me.Label38.TabIndex = 66
+        Me.Label38.Text = "NC"
+        '
+        'Label32
+        '
+        Me.Label32.AutoSize = True
+        Me.Label32.Location = New System.Drawing.Point(56, 44)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(22, 13)
+        Me.Label32.TabIndex = 60
+        Me.Label32.Text = "NC"
+        '
+        'Label39
+        '
+        Me.Label39.AutoSize = True
+        Me.Label39.Location = New System.Drawing.Point(27, 286)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(21, 13)
+        Me.Label39.TabIndex = 65
+        Me.Label39.Text = "Off"
+        '
+        'Label33
+        '
+        Me.Label33.AutoSize = True
+        Me.Label33.Location = New System.Drawing.Point(27, 44)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(21, 13)
+        Me.Label33.TabIndex = 59
+        Me.Label33.Text = "Off"
+        '
+        'Label40
+        '
+        Me.Label40.AutoSize = True
+        Me.Label40.Location = New System.Drawing.Point(6, 286)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(21, 13)
+        Me.Label40.TabIndex = 64
+        Me.Label40.Text = "On"
+        '
+        'Label34
+        '
+        Me.Label34.AutoSize = True
+        Me.Label34.Location = New System.Drawing.Point(6, 44)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(21, 13)
+        Me.Label34.TabIndex = 58
+        Me.Label34.Text = "On"
+        '
+        'Relay8StartupNoData
+        '
+        Me.Relay8StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay8StartupNoData.HideText = False
+        Me.Relay8StartupNoData.Location = New System.Drawing.Point(8, 268)
+        Me.Relay8StartupNoData.Name = "Relay8StartupNoData"
+        Me.Relay8StartupNoData.NothingStatus = True
+        Me.Relay8StartupNoData.OffStatus = False
+        Me.Relay8StartupNoData.OnStatus = False
+        Me.Relay8StartupNoData.SetGetTime = 0
+        Me.Relay8StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay8StartupNoData.TabIndex = 45
+        '
+        'Relay7StartupNoData
+        '
+        Me.Relay7StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay7StartupNoData.HideText = False
+        Me.Relay7StartupNoData.Location = New System.Drawing.Point(8, 239)
+        Me.Relay7StartupNoData.Name = "Relay7StartupNoData"
+        Me.Relay7StartupNoData.NothingStatus = True
+        Me.Relay7StartupNoData.OffStatus = False
+        Me.Relay7StartupNoData.OnStatus = False
+        Me.Relay7StartupNoData.SetGetTime = 0
+        Me.Relay7StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay7StartupNoData.TabIndex = 44
+        '
+        'Relay6StartupNoData
+        '
+        Me.Relay6StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay6StartupNoData.HideText = False
+        Me.Relay6StartupNoData.Location = New System.Drawing.Point(8, 210)
+        Me.Relay6StartupNoData.Name = "Relay6StartupNoData"
+        Me.Relay6StartupNoData.NothingStatus = True
+        Me.Relay6StartupNoData.OffStatus = False
+        Me.Relay6StartupNoData.OnStatus = False
+        Me.Relay6StartupNoData.SetGetTime = 0
+        Me.Relay6StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay6StartupNoData.TabIndex = 43
+        '
+        'Relay5StartupNoData
+        '
+        Me.Relay5StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay5StartupNoData.HideText = False
+        Me.Relay5StartupNoData.Location = New System.Drawing.Point(8, 181)
+        Me.Relay5StartupNoData.Name = "Relay5StartupNoData"
+        Me.Relay5StartupNoData.NothingStatus = True
+        Me.Relay5StartupNoData.OffStatus = False
+        Me.Relay5StartupNoData.OnStatus = False
+        Me.Relay5StartupNoData.SetGetTime = 0
+        Me.Relay5StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay5StartupNoData.TabIndex = 42
+        '
+        'Relay4StartupNoData
+        '
+        Me.Relay4StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay4StartupNoData.HideText = False
+        Me.Relay4StartupNoData.Location = New System.Drawing.Point(8, 152)
+        Me.Relay4StartupNoData.Name = "Relay4StartupNoData"
+        Me.Relay4StartupNoData.NothingStatus = True
+        Me.Relay4StartupNoData.OffStatus = False
+        Me.Relay4StartupNoData.OnStatus = False
+        Me.Relay4StartupNoData.SetGetTime = 0
+        Me.Relay4StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay4StartupNoData.TabIndex = 41
+        '
+        'Relay3StartupNoData
+        '
+        Me.Relay3StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay3StartupNoData.HideText = False
+        Me.Relay3StartupNoData.Location = New System.Drawing.Point(8, 123)
+        Me.Relay3StartupNoData.Name = "Relay3StartupNoData"
+        Me.Relay3StartupNoData.NothingStatus = True
+        Me.Relay3StartupNoData.OffStatus = False
+        Me.Relay3StartupNoData.OnStatus = False
+        Me.Relay3StartupNoData.SetGetTime = 0
+        Me.Relay3StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay3StartupNoData.TabIndex = 40
+        '
+        'Relay2StartupNoData
+        '
+        Me.Relay2StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay2StartupNoData.HideText = False
+        Me.Relay2StartupNoData.Location = New System.Drawing.Point(8, 94)
+        Me.Relay2StartupNoData.Name = "Relay2StartupNoData"
+        Me.Relay2StartupNoData.NothingStatus = True
+        Me.Relay2StartupNoData.OffStatus = False
+        Me.Relay2StartupNoData.OnStatus = False
+        Me.Relay2StartupNoData.SetGetTime = 0
+        Me.Relay2StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay2StartupNoData.TabIndex = 39
+        '
+        'Relay1StartupNoData
+        '
+        Me.Relay1StartupNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay1StartupNoData.HideText = False
+        Me.Relay1StartupNoData.Location = New System.Drawing.Point(8, 65)
+        Me.Relay1StartupNoData.Name = "Relay1StartupNoData"
+        Me.Relay1StartupNoData.NothingStatus = True
+        Me.Relay1StartupNoData.OffStatus = False
+        Me.Relay1StartupNoData.OnStatus = False
+        Me.Relay1StartupNoData.SetGetTime = 0
+        Me.Relay1StartupNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay1StartupNoData.TabIndex = 38
+        '
+        'NumericUpDown1
+        '
+        Me.NumericUpDown1.Location = New System.Drawing.Point(-121, 255)
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        Me.NumericUpDown1.Name = "NumericUpDown1"
+        Me.NumericUpDown1.Size = New System.Drawing.Size(83, 20)
+        Me.NumericUpDown1.TabIndex = 10
+        Me.NumericUpDown1.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.BackColor = System.Drawing.Color.Silver
+        Me.GroupBox3.Controls.Add(Me.Label44)
+        Me.GroupBox3.Controls.Add(Me.Label45)
+        Me.GroupBox3.Controls.Add(Me.Label46)
+        Me.GroupBox3.Controls.Add(Me.Label35)
+        Me.GroupBox3.Controls.Add(Me.Relay8RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Label43)
+        Me.GroupBox3.Controls.Add(Me.Label36)
+        Me.GroupBox3.Controls.Add(Me.Relay7RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Label37)
+        Me.GroupBox3.Controls.Add(Me.Relay6RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Relay5RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Relay4RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Relay3RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Relay2RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Relay1RunningNoData)
+        Me.GroupBox3.Controls.Add(Me.Label11)
+        Me.GroupBox3.Location = New System.Drawing.Point(685, 88)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(200, 302)
+        Me.GroupBox3.TabIndex = 62
+        Me.GroupBox3.TabStop = False
+        '
+        'Label44
+        '
+        Me.Label44.AutoSize = True
+        Me.Label44.Location = New System.Drawing.Point(53, 286)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(22, 13)
+        Me.Label44.TabIndex = 72
+        Me.Label44.Text = "NC"
+        '
+        'Label45
+        '
+        Me.Label45.AutoSize = True
+        Me.Label45.Location = New System.Drawing.Point(24, 286)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(21, 13)
+        Me.Label45.TabIndex = 71
+        Me.Label45.Text = "Off"
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Location = New System.Drawing.Point(3, 286)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(21, 13)
+        Me.Label46.TabIndex = 70
+        Me.Label46.Text = "On"
+        '
+        'Label35
+        '
+        Me.Label35.AutoSize = True
+        Me.Label35.Location = New System.Drawing.Point(53, 44)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(22, 13)
+        Me.Label35.TabIndex = 63
+        Me.Label35.Text = "NC"
+        '
+        'Relay8RunningNoData
+        '
+        Me.Relay8RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay8RunningNoData.HideText = False
+        Me.Relay8RunningNoData.Location = New System.Drawing.Point(6, 268)
+        Me.Relay8RunningNoData.Name = "Relay8RunningNoData"
+        Me.Relay8RunningNoData.NothingStatus = True
+        Me.Relay8RunningNoData.OffStatus = False
+        Me.Relay8RunningNoData.OnStatus = False
+        Me.Relay8RunningNoData.SetGetTime = 0
+        Me.Relay8RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay8RunningNoData.TabIndex = 54
+        '
+        'Label43
+        '
+        Me.Label43.AutoSize = True
+        Me.Label43.Location = New System.Drawing.Point(3, 286)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(21, 13)
+        Me.Label43.TabIndex = 67
+        Me.Label43.Text = "On"
+        '
+        'Label36
+        '
+        Me.Label36.AutoSize = True
+        Me.Label36.Location = New System.Drawing.Point(24, 44)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(21, 13)
+        Me.Label36.TabIndex = 62
+        Me.Label36.Text = "Off"
+        '
+        'Relay7RunningNoData
+        '
+        Me.Relay7RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay7RunningNoData.HideText = False
+        Me.Relay7RunningNoData.Location = New System.Drawing.Point(6, 239)
+        Me.Relay7RunningNoData.Name = "Relay7RunningNoData"
+        Me.Relay7RunningNoData.NothingStatus = True
+        Me.Relay7RunningNoData.OffStatus = False
+        Me.Relay7RunningNoData.OnStatus = False
+        Me.Relay7RunningNoData.SetGetTime = 0
+        Me.Relay7RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay7RunningNoData.TabIndex = 53
+        '
+        'Label37
+        '
+        Me.Label37.AutoSize = True
+        Me.Label37.Location = New System.Drawing.Point(3, 44)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(21, 13)
+        Me.Label37.TabIndex = 61
+        Me.Label37.Text = "On"
+        '
+        'Relay6RunningNoData
+        '
+        Me.Relay6RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay6RunningNoData.HideText = False
+        Me.Relay6RunningNoData.Location = New System.Drawing.Point(6, 210)
+        Me.Relay6RunningNoData.Name = "Relay6RunningNoData"
+        Me.Relay6RunningNoData.NothingStatus = True
+        Me.Relay6RunningNoData.OffStatus = False
+        Me.Relay6RunningNoData.OnStatus = False
+        Me.Relay6RunningNoData.SetGetTime = 0
+        Me.Relay6RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay6RunningNoData.TabIndex = 52
+        '
+        'Relay5RunningNoData
+        '
+        Me.Relay5RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay5RunningNoData.HideText = False
+        Me.Relay5RunningNoData.Location = New System.Drawing.Point(6, 181)
+        Me.Relay5RunningNoData.Name = "Relay5RunningNoData"
+        Me.Relay5RunningNoData.NothingStatus = True
+        Me.Relay5RunningNoData.OffStatus = False
+        Me.Relay5RunningNoData.OnStatus = False
+        Me.Relay5RunningNoData.SetGetTime = 0
+        Me.Relay5RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay5RunningNoData.TabIndex = 51
+        '
+        'Relay4RunningNoData
+        '
+        Me.Relay4RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay4RunningNoData.HideText = False
+        Me.Relay4RunningNoData.Location = New System.Drawing.Point(6, 152)
+        Me.Relay4RunningNoData.Name = "Relay4RunningNoData"
+        Me.Relay4RunningNoData.NothingStatus = True
+        Me.Relay4RunningNoData.OffStatus = False
+        Me.Relay4RunningNoData.OnStatus = False
+        Me.Relay4RunningNoData.SetGetTime = 0
+        Me.Relay4RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay4RunningNoData.TabIndex = 50
+        '
+        'Relay3RunningNoData
+        '
+        Me.Relay3RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay3RunningNoData.HideText = False
+        Me.Relay3RunningNoData.Location = New System.Drawing.Point(6, 123)
+        Me.Relay3RunningNoData.Name = "Relay3RunningNoData"
+        Me.Relay3RunningNoData.NothingStatus = True
+        Me.Relay3RunningNoData.OffStatus = False
+        Me.Relay3RunningNoData.OnStatus = False
+        Me.Relay3RunningNoData.SetGetTime = 0
+        Me.Relay3RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay3RunningNoData.TabIndex = 49
+        '
+        'Relay2RunningNoData
+        '
+        Me.Relay2RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay2RunningNoData.HideText = False
+        Me.Relay2RunningNoData.Location = New System.Drawing.Point(6, 94)
+        Me.Relay2RunningNoData.Name = "Relay2RunningNoData"
+        Me.Relay2RunningNoData.NothingStatus = True
+        Me.Relay2RunningNoData.OffStatus = False
+        Me.Relay2RunningNoData.OnStatus = False
+        Me.Relay2RunningNoData.SetGetTime = 0
+        Me.Relay2RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay2RunningNoData.TabIndex = 48
+        '
+        'Relay1RunningNoData
+        '
+        Me.Relay1RunningNoData.BackColor = System.Drawing.Color.Transparent
+        Me.Relay1RunningNoData.HideText = False
+        Me.Relay1RunningNoData.Location = New System.Drawing.Point(6, 65)
+        Me.Relay1RunningNoData.Name = "Relay1RunningNoData"
+        Me.Relay1RunningNoData.NothingStatus = True
+        Me.Relay1RunningNoData.OffStatus = False
+        Me.Relay1RunningNoData.OnStatus = False
+        Me.Relay1RunningNoData.SetGetTime = 0
+        Me.Relay1RunningNoData.Size = New System.Drawing.Size(193, 36)
+        Me.Relay1RunningNoData.TabIndex = 47
+        '
+        'LossOfDataAtStartupMatchOutput1
+        '
+        Me.LossOfDataAtStartupMatchOutput1.AutoSize = True
+        Me.LossOfDataAtStartupMatchOutput1.BackColor = System.Drawing.Color.Silver
+        Me.LossOfDataAtStartupMatchOutput1.Location = New System.Drawing.Point(637, 11)
+        Me.LossOfDataAtStartupMatchOutput1.Name = "LossOfDataAtStartupMatchOutput1"
+        Me.LossOfDataAtStartupMatchOutput1.Size = New System.Drawing.Size(282, 17)
+        Me.LossOfDataAtStartupMatchOutput1.TabIndex = 63
+        Me.LossOfDataAtStartupMatchOutput1.Text = "Force loss of data at startup settings to match output 1"
+        Me.LossOfDataAtStartupMatchOutput1.UseVisualStyleBackColor = False
+        '
+        'LossOfDataWhenRunningMatchOutput1
+        '
+        Me.LossOfDataWhenRunningMatchOutput1.AutoSize = True
+        Me.LossOfDataWhenRunningMatchOutput1.BackColor = System.Drawing.Color.Silver
+        Me.LossOfDataWhenRunningMatchOutput1.Location = New System.Drawing.Point(289, 11)
+        Me.LossOfDataWhenRunningMatchOutput1.Name = "LossOfDataWhenRunningMatchOutput1"
+        Me.LossOfDataWhenRunningMatchOutput1.Size = New System.Drawing.Size(302, 17)
+        Me.LossOfDataWhenRunningMatchOutput1.TabIndex = 64
+        Me.LossOfDataWhenRunningMatchOutput1.Text = "Force loss of data when running settings to match output 1"
+        Me.LossOfDataWhenRunningMatchOutput1.UseVisualStyleBackColor = False
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(634, 395)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(88, 13)
+        Me.Label3.TabIndex = 65
+        Me.Label3.Text = "NC = No Change"
+        '
+        'ControlPannel_02_01
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Silver
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.LossOfDataWhenRunningMatchOutput1)
+        Me.Controls.Add(Me.LossOfDataAtStartupMatchOutput1)
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.LCM_Address)
+        Me.Controls.Add(Me.AllRelaysUseSameBankAddress)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label21)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.Label19)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.DoubleBuffered = True
+        Me.Name = "ControlPannel_02_01"
+        Me.Size = New System.Drawing.Size(982, 414)
+        CType(Me.Relay1BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Relay8BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Relay7BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Relay6BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Relay5BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Relay4BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Relay3BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Relay2BankAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.LCM_Address.ResumeLayout(False)
+        Me.LCM_Address.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents _8WayTickBox1 As _8WayTickBox
+    Friend WithEvents _8WayTickBox2 As _8WayTickBox
+    Friend WithEvents _8WayTickBox3 As _8WayTickBox
+    Friend WithEvents _8WayTickBox4 As _8WayTickBox
+    Friend WithEvents _8WayTickBox5 As _8WayTickBox
+    Friend WithEvents _8WayTickBox6 As _8WayTickBox
+    Friend WithEvents _8WayTickBox7 As _8WayTickBox
+    Friend WithEvents _8WayTickBox8 As _8WayTickBox
+    Friend WithEvents Relay1BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay8BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay7BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay6BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay5BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay4BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay3BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay2BankAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Relay1StartupNoData As _3WayTickBox
+    Friend WithEvents Relay2StartupNoData As _3WayTickBox
+    Friend WithEvents Relay3StartupNoData As _3WayTickBox
+    Friend WithEvents Relay4StartupNoData As _3WayTickBox
+    Friend WithEvents Relay5StartupNoData As _3WayTickBox
+    Friend WithEvents Relay6StartupNoData As _3WayTickBox
+    Friend WithEvents Relay7StartupNoData As _3WayTickBox
+    Friend WithEvents Relay8StartupNoData As _3WayTickBox
+    Friend WithEvents Relay8RunningNoData As _3WayTickBox
+    Friend WithEvents Relay7RunningNoData As _3WayTickBox
+    Friend WithEvents Relay6RunningNoData As _3WayTickBox
+    Friend WithEvents Relay5RunningNoData As _3WayTickBox
+    Friend WithEvents Relay4RunningNoData As _3WayTickBox
+    Friend WithEvents Relay3RunningNoData As _3WayTickBox
+    Friend WithEvents Relay2RunningNoData As _3WayTickBox
+    Friend WithEvents Relay1RunningNoData As _3WayTickBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents AllRelaysUseSameBankAddress As System.Windows.Forms.CheckBox
+    Friend WithEvents LCM_Address As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents LossOfDataAtStartupMatchOutput1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LossOfDataWhenRunningMatchOutput1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+
+End Class

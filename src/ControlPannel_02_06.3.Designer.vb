@@ -1,0 +1,66 @@
+Partial Class ControlPannel_02_06
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents gbDimmingAddress As System.Windows.Forms.GroupBox
+    Friend WithEvents Relay2DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay8DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay7DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay6DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay5DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay4DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay3DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Relay1DimAddress As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents rbSwitching As System.Windows.Forms.RadioButton
+    Friend WithEvents rbDimming As System.Windows.Forms.RadioButton
+    Friend WithEvents TabBox As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_Address As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_LossOfData As System.Windows.Forms.TabPage
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents TabPage_SwitchingLevels As System.Windows.Forms.TabPage
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents gbRelayOnLevel As System.Windows.Forms.GroupBox
+    Friend WithEvents gbRelayOffLevel As System.Windows.Forms.GroupBox
+    Friend WithEvents lbOP1_RelayON As System.Windows.Forms.Label
+    Friend WithEvents hsbOP8_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP7_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP6_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP5_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP4_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP3_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP2_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP1_RelayON As System.Windows.Forms.HScrollBar
+    Friend WithEvents lbOP8_RelayON As System.Windows.Forms.Label
+    Friend WithEvents lbOP7_RelayON As System.Windows.Forms.Label
+    Friend WithEvents lbOP6_RelayON As System.Windows.Forms.Label
+    Friend WithEvents lbOP5_RelayON As System.Windows.Forms.Label
+    Friend WithEvents lbOP4_RelayON As System.Windows.Forms.Label
+    Friend WithEvents lbOP3_RelayON As System.Windows.Forms.Label
+    Friend WithEvents lbOP2_RelayON As System.Windows.Forms.Label
+    Friend WithEvents lbOP8_RelayOFF As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class ControlPannel_02_07c
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents lbOP7_RelayOFF As System.Windows.Forms.Label
+    Friend WithEvents hsbOP1_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents lbOP6_RelayOFF As System.Windows.Forms.Label
+    Friend WithEvents hsbOP2_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents lbOP5_RelayOFF As System.Windows.Forms.Label
+    Friend WithEvents hsbOP3_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents lbOP4_RelayOFF As System.Windows.Forms.Label
+    Friend WithEvents hsbOP4_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents lbOP3_RelayOFF As System.Windows.Forms.Label
+    Friend WithEvents hsbOP5_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents lbOP2_RelayOFF As System.Windows.Forms.Label
+    Friend WithEvents hsbOP6_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents lbOP1_RelayOFF As System.Windows.Forms.Label
+    Friend WithEvents hsbOP7_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents hsbOP8_RelayOFF As System.Windows.Forms.HScrollBar
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents chkSelectCurtainD As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelectCurtainC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelectCurtainB As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelectCurtainA As System.Windows.Forms.CheckBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents TabPage_CurtainControl As System.Windows.Forms.TabPage
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents nudDirectionDelayA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMotorRunA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents nudDirectionDelayC As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMotorRunC As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudDirectionDelayB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMotorRunB As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents nudDirectionDelayD As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudMotorRunD As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents rbDMX As System.Windows.Forms.RadioButton
+    Friend WithEvents gb_DMXAddress As System.Windows.Forms.GroupBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents chkSelectCurtain_DMX_D As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelectCurtain_DMX_C As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSelectCurtain_DMX_B As System.Windows.Forms.CheckBox
+End Class
