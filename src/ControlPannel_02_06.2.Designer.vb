@@ -1,14 +1,14 @@
 Partial Class ControlPannel_02_06
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents _8WayTickBox1 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox2 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox3 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox4 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox5 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox6 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox7 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox8 As MisaNor._8WayTickBox
+    Friend WithEvents _8WayTickBox1 As _8WayTickBox
+    Friend WithEvents _8WayTickBox2 As _8WayTickBox
+    Friend WithEvents _8WayTickBox3 As _8WayTickBox
+    Friend WithEvents _8WayTickBox4 As _8WayTickBox
+    Friend WithEvents _8WayTickBox5 As _8WayTickBox
+    Friend WithEvents _8WayTickBox6 As _8WayTickBox
+    Friend WithEvents _8WayTickBox7 As _8WayTickBox
+    Friend WithEvents _8WayTickBox8 As _8WayTickBox
     Friend WithEvents Relay1BankAddress As System.Windows.Forms.NumericUpDown
     Friend WithEvents Relay8BankAddress As System.Windows.Forms.NumericUpDown
     Friend WithEvents Relay7BankAddress As System.Windows.Forms.NumericUpDown
@@ -25,22 +25,22 @@ Partial Class ControlPannel_02_06
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents Relay1StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay2StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay3StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay4StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay5StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay6StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay7StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay8StartupNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay8RunningNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay7RunningNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay6RunningNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay5RunningNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay4RunningNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay3RunningNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay2RunningNoData As MisaNor._3WayTickBox
-    Friend WithEvents Relay1RunningNoData As MisaNor._3WayTickBox
+    Friend WithEvents Relay1StartupNoData As _3WayTickBox
+    Friend WithEvents Relay2StartupNoData As _3WayTickBox
+    Friend WithEvents Relay3StartupNoData As _3WayTickBox
+    Friend WithEvents Relay4StartupNoData As _3WayTickBox
+    Friend WithEvents Relay5StartupNoData As _3WayTickBox
+    Friend WithEvents Relay6StartupNoData As _3WayTickBox
+    Friend WithEvents Relay7StartupNoData As _3WayTickBox
+    Friend WithEvents Relay8StartupNoData As _3WayTickBox
+    Friend WithEvents Relay8RunningNoData As _3WayTickBox
+    Friend WithEvents Relay7RunningNoData As _3WayTickBox
+    Friend WithEvents Relay6RunningNoData As _3WayTickBox
+    Friend WithEvents Relay5RunningNoData As _3WayTickBox
+    Friend WithEvents Relay4RunningNoData As _3WayTickBox
+    Friend WithEvents Relay3RunningNoData As _3WayTickBox
+    Friend WithEvents Relay2RunningNoData As _3WayTickBox
+    Friend WithEvents Relay1RunningNoData As _3WayTickBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents AllRelaysUseSameBankAddress As System.Windows.Forms.CheckBox

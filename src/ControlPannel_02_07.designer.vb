@@ -22,14 +22,14 @@ Partial Public Class ControlPannel_02_07
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents _8WayTickBox1 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox2 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox3 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox4 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox5 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox6 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox7 As MisaNor._8WayTickBox
-    Friend WithEvents _8WayTickBox8 As MisaNor._8WayTickBox
+    Friend WithEvents _8WayTickBox1 As _8WayTickBox
+    Friend WithEvents _8WayTickBox2 As _8WayTickBox
+    Friend WithEvents _8WayTickBox3 As _8WayTickBox
+    Friend WithEvents _8WayTickBox4 As _8WayTickBox
+    Friend WithEvents _8WayTickBox5 As _8WayTickBox
+    Friend WithEvents _8WayTickBox6 As _8WayTickBox
+    Friend WithEvents _8WayTickBox7 As _8WayTickBox
+    Friend WithEvents _8WayTickBox8 As _8WayTickBox
     Friend WithEvents Relay1BankAddress As System.Windows.Forms.NumericUpDown
     Friend WithEvents Relay8BankAddress As System.Windows.Forms.NumericUpDown
     Friend WithEvents Relay7BankAddress As System.Windows.Forms.NumericUpDown

@@ -8,14 +8,14 @@ Partial Class ControlPannel_03_01
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents ControlPlate_RelaySetup8 As MisaNor.ControlPlate_RelaySetup
-    Friend WithEvents ControlPlate_RelaySetup7 As MisaNor.ControlPlate_RelaySetup
-    Friend WithEvents ControlPlate_RelaySetup6 As MisaNor.ControlPlate_RelaySetup
-    Friend WithEvents ControlPlate_RelaySetup5 As MisaNor.ControlPlate_RelaySetup
-    Friend WithEvents ControlPlate_RelaySetup4 As MisaNor.ControlPlate_RelaySetup
-    Friend WithEvents ControlPlate_RelaySetup3 As MisaNor.ControlPlate_RelaySetup
-    Friend WithEvents ControlPlate_RelaySetup2 As MisaNor.ControlPlate_RelaySetup
-    Friend WithEvents ControlPlate_RelaySetup1 As MisaNor.ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup8 As ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup7 As ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup6 As ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup5 As ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup4 As ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup3 As ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup2 As ControlPlate_RelaySetup
+    Friend WithEvents ControlPlate_RelaySetup1 As ControlPlate_RelaySetup
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents Panel10 As System.Windows.Forms.Panel
     Friend WithEvents Panel9 As System.Windows.Forms.Panel

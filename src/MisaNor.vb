@@ -94,8 +94,9 @@ Public Class MisaNor
         Dim t As String
         Try
             ' My.Application.Deployment throws when the application was not installed through
-            ' ClickOnce, for example when run from the debugger. In that case the catch shows "X".
-            t = "Version: 1.0.0." & My.Application.Deployment.CurrentVersion.MinorRevision
+            ' ClickOnce, for example when run from the debugger, and is missing where the runtime
+            ' has no deployment support; it is bound late for that. In both cases the catch shows "X".
+            t = "Version: 1.0.0." & CObj(My.Application).Deployment.CurrentVersion.MinorRevision
         Catch ex As Exception
             t = "Version: 1.0.0.X"
         End Try

@@ -1,0 +1,189 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program once, as My.Application starts it, on its own UI thread, and drives it:
+''' runs code on that thread, answers its message boxes and file dialogs, and runs the stand-in
+''' device in the program's folder.
+''' </summary>
+Public Module App
+
+    Public WorkDir As String
+    Public Form As Global.MisaNor.MisaNor
+    ''' <summary>What the main window showed when it had loaded, before any test used it.</summary>
+    Public PanelsShownAtLoad As Boolean(), VersionAtLoad As String, StartShownAtLoad As Boolean
+    ''' <summary>The texts of the message boxes answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Answers As New Queue(Of Object)
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private Responder As Windows.Forms.Timer
+    Private Device As Process
+
+    Public Sub Start()
+        If Form IsNot Nothing Then Return
+        WorkDir = IO.Path.Combine(IO.Path.GetTempPath(), "misanor-tests-" & Process.GetCurrentProcess().Id)
+        IO.Directory.CreateDirectory(WorkDir)
+        Environment.CurrentDirectory = WorkDir
+        Dim ui As New Thread(Sub() GetType(Global.MisaNor.MisaNor).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Dim deadline = Date.Now.AddSeconds(60)
+        Do While Form Is Nothing
+            If Date.Now > deadline Then Throw New TimeoutException("the main form did not open")
+            Thread.Sleep(200)
+            Form = Application.OpenForms.OfType(Of Global.MisaNor.MisaNor)().FirstOrDefault()
+        Loop
+        ' MisaNor_Load ends by hiding every panel, the memory panel (added last) among them.
+        Do Until Form.IsHandleCreated AndAlso Form.ControlPannel_Memory.Parent IsNot Nothing AndAlso Not Form.ControlPannel_Memory.Visible
+            If Date.Now > deadline Then Throw New TimeoutException("the main form did not load")
+            Thread.Sleep(100)
+        Loop
+        OnUi(Sub()
+                 PanelsShownAtLoad = Form.Controls.OfType(Of UserControl)().Select(Function(p) p.Visible).ToArray()
+                 VersionAtLoad = Form.lbSoftwareVersion.Text
+                 StartShownAtLoad = Form.cmdStart.Visible
+             End Sub)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() StopApp(ui)
+        OnUi(Sub()
+                 Responder = New Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler Responder.Tick, AddressOf Respond
+                 Responder.Start()
+             End Sub)
+    End Sub
+
+    ''' <summary>Closes the program as File > Exit does, once the tests are done.</summary>
+    Private Sub StopApp(ByVal ui As Thread)
+        StopDevice()
+        OnUi(Sub() Form.Close())
+        ui.Join(10000)
+        IO.Directory.Delete(WorkDir, True)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the program if needed, clears the answers and messages, and uncovers the work area.
+    ''' </summary>
+    Public Sub Begin()
+        Start()
+        Messages.Clear()
+        Answers.Clear()
+        OnUi(Sub()
+                 If Form.cmdStart.Visible Then Form.cmdStart.PerformClick()
+             End Sub)
+    End Sub
+
+    Public Sub OnUi(ByVal action As Action)
+        Form.Invoke(action)
+    End Sub
+
+    Public Function OnUi(Of T)(ByVal f As Func(Of T)) As T
+        Return CType(Form.Invoke(f), T)
+    End Function
+
+    ''' <summary>
+    ''' Queues answers for the next modal windows: a DialogResult for a message box (one with no
+    ''' answer queued gets OK), a path for a file dialog.
+    ''' </summary>
+    Public Sub Answer(ByVal ParamArray items As Object())
+        SyncLock Answers
+            For Each item In items
+                Answers.Enqueue(item)
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>Clicks a button or menu item on the UI thread, answering what it opens.</summary>
+    Public Sub Click(ByVal item As Object, ByVal ParamArray answersFor As Object())
+        Answer(answersFor)
+        OnUi(Sub() item.PerformClick())
+    End Sub
+
+    Private Sub Respond(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If Answered.Contains(f) Then Continue For
+            Dim t = f.GetType()
+            Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+            If t.Name = "MessageBoxForm" Then
+                Answered.Add(f)
+                Messages.Add(CStr(t.GetField("msgbox_text", flags).GetValue(f)))
+                Dim result As Object = DialogResult.OK
+                SyncLock Answers
+                    If Answers.Count > 0 Then result = Answers.Dequeue()
+                End SyncLock
+                f.DialogResult = CType(result, DialogResult)
+            ElseIf t.Name = "DialogForm" Then
+                Answered.Add(f)
+                Dim dialog = t.GetField("owner", flags).GetValue(f)
+                Dim path As String
+                SyncLock Answers
+                    path = CStr(Answers.Dequeue())
+                End SyncLock
+                CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = path
+                GetType(FileDialog).GetMethod("OnClickOpenSaveButton", flags).Invoke(dialog, New Object() {Nothing, EventArgs.Empty})
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Waits until the condition holds, letting the UI thread run meanwhile.</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+        Dim deadline = Date.Now.AddSeconds(seconds)
+        Do Until OnUi(condition)
+            If Date.Now > deadline Then Throw New TimeoutException("condition not reached")
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Starts the stand-in device with the given image file, linked as ./COM5 in the program's
+    ''' folder; what it stores is saved to device.hex there.
+    ''' </summary>
+    Public Sub StartDevice(ByVal image As String, Optional ByVal identity As String = Nothing)
+        StopDevice()
+        Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Device.exe") & """ """ & image & """ --port 5 --save device.hex" & If(identity Is Nothing, "", " --id " & identity))
+        psi.WorkingDirectory = WorkDir
+        psi.UseShellExecute = False
+        psi.RedirectStandardInput = True
+        psi.RedirectStandardOutput = True
+        IO.File.Delete(IO.Path.Combine(WorkDir, "device.hex"))
+        Device = Process.Start(psi)
+        Device.StandardOutput.ReadLine()
+    End Sub
+
+    ''' <summary>Puts bytes on the line from the device, as QS200 output bus traffic.</summary>
+    Public Sub DeviceSends(ByVal text As String)
+        Device.StandardInput.Write(text)
+        Device.StandardInput.Flush()
+    End Sub
+
+    Public Sub StopDevice()
+        OnUi(Sub() Form.ComPort.Close())
+        If Device Is Nothing Then Return
+        If Not Device.HasExited Then Device.Kill()
+        Device.WaitForExit()
+        Device = Nothing
+        IO.File.Delete(IO.Path.Combine(WorkDir, "COM5"))
+    End Sub
+
+    ''' <summary>The path of a new file in the program's folder.</summary>
+    Public Function NewFile(ByVal name As String) As String
+        Dim path = IO.Path.Combine(WorkDir, name)
+        IO.File.Delete(path)
+        Return path
+    End Function
+
+    ''' <summary>The 128 bytes of a file in the format of Save to file, as hex pairs.</summary>
+    Public Function ReadImage(ByVal path As String) As String()
+        Dim bytes As New List(Of String)
+        For Each line In IO.File.ReadAllLines(path)
+            If line.StartsWith(":10") Then
+                For k = 0 To 15
+                    bytes.Add(line.Substring(9 + (k * 2), 2))
+                Next
+            End If
+        Next
+        Return bytes.ToArray()
+    End Function
+
+End Module
