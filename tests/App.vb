@@ -113,8 +113,9 @@ Public Module App
                     If Answers.Count > 0 Then result = Answers.Dequeue()
                 End SyncLock
                 f.DialogResult = CType(result, DialogResult)
-            ElseIf t.Name = "DialogForm" Then
-                Answered.Add(f)
+            ElseIf t.Name = "DialogForm" AndAlso TypeOf Answers.FirstOrDefault() Is String Then
+                ' A file dialog keeps its form from one showing to the next, so it is answered
+                ' whenever a path waits in the queue.
                 Dim dialog = t.GetField("owner", flags).GetValue(f)
                 Dim path As String
                 SyncLock Answers
@@ -185,5 +186,21 @@ Public Module App
         Next
         Return bytes.ToArray()
     End Function
+
+    ''' <summary>Writes 128 bytes, as hex pairs, in the format of Save to file.</summary>
+    Public Sub WriteImage(ByVal path As String, ByVal bytes As String())
+        Dim lines As New List(Of String)
+        For r = 0 To 7
+            Dim sum As Integer = 16 + (r * 16)
+            Dim line = ":1000" & (r * 16).ToString("X2") & "00"
+            For k = 0 To 15
+                line &= bytes((r * 16) + k)
+                sum += Convert.ToInt32(bytes((r * 16) + k), 16)
+            Next
+            lines.Add(line & ((256 - (sum Mod 256)) Mod 256).ToString("X2"))
+        Next
+        lines.Add(":00000001FF")
+        IO.File.WriteAllLines(path, lines)
+    End Sub
 
 End Module
