@@ -26,6 +26,8 @@ Public Module App
         WorkDir = IO.Path.Combine(IO.Path.GetTempPath(), "misanor-tests-" & Process.GetCurrentProcess().Id)
         IO.Directory.CreateDirectory(WorkDir)
         Environment.CurrentDirectory = WorkDir
+        ' Mono's file dialogs open on the desktop folder while no folder has been saved yet.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim ui As New Thread(Sub() GetType(Global.MisaNor.MisaNor).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
