@@ -104,6 +104,8 @@ Partial Module TypeSelection
             Select Case id
                 Case "02303420", "02303620", "03303120", "03303320"
                     .ResetFactoryDefaultsToolStripMenuItem.Enabled = True
+                    ' Setup Next Module chains LCMD 16-8 units, as cmdNextUnit_Click expects.
+                    .cmdNextUnit.Visible = (id = "02303620")
                 Case "01303162", "01303163"
                     .cmdNextUnit.Visible = (Data(12) <> "00")
                 Case "01303167"

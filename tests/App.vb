@@ -11,6 +11,8 @@ Imports System.Threading
 Public Module App
 
     Public WorkDir As String
+    ''' <summary>The folder of the tests, the program and the stand-in device.</summary>
+    Public ReadOnly TestDir As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location)
     Public Form As Global.MisaNor.MisaNor
     ''' <summary>What the main window showed when it had loaded, before any test used it.</summary>
     Public PanelsShownAtLoad As Boolean(), VersionAtLoad As String, StartShownAtLoad As Boolean
@@ -59,7 +61,7 @@ Public Module App
     ''' <summary>Closes the program as File > Exit does, once the tests are done.</summary>
     Private Sub StopApp(ByVal ui As Thread)
         StopDevice()
-        OnUi(Sub() Form.Close())
+        OnUi(Sub() Form.Menu_Exit.PerformClick())
         ui.Join(10000)
         IO.Directory.Delete(WorkDir, True)
     End Sub
@@ -144,7 +146,7 @@ Public Module App
     ''' </summary>
     Public Sub StartDevice(ByVal image As String, Optional ByVal identity As String = Nothing)
         StopDevice()
-        Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Device.exe") & """ """ & image & """ --port 5 --save device.hex" & If(identity Is Nothing, "", " --id " & identity))
+        Dim psi As New ProcessStartInfo("mono", """" & IO.Path.Combine(TestDir, "Device.exe") & """ """ & image & """ --port 5 --save device.hex" & If(identity Is Nothing, "", " --id " & identity))
         psi.WorkingDirectory = WorkDir
         psi.UseShellExecute = False
         psi.RedirectStandardInput = True
@@ -187,6 +189,38 @@ Public Module App
             End If
         Next
         Return bytes.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The factory image of a panel, as its own code builds it, with the identity bytes 0 to 3
+    ''' replaced when an id is given.
+    ''' </summary>
+    Public Function FactoryImage(ByVal panel As String, Optional ByVal id As String = Nothing) As String()
+        Dim image = App.OnUi(Function()
+                            Dim f = App.Form
+                            Select Case panel
+                                Case "ControlPannel_01_01" : Return CType(f.ControlPannel_01_01.SetFactoryDefaults(False, True, False, False, False), String())
+                                Case "ControlPannel_01_01g" : Return CType(f.ControlPannel_01_01g.SetFactoryDefaults(False, True, False, False, False, False, False), String())
+                                Case "ControlPannel_01_01j" : Return CType(f.ControlPannel_01_01j.SetFactoryDefaults(False, True, False, True, False, True, False), String())
+                                Case "ControlPannel_01_01m" : Return CType(f.ControlPannel_01_01m.SetFactoryDefaults(False, True, False, True, False, False, False), String())
+                                Case "ControlPannel_01_02" : Return CType(f.ControlPannel_01_02.SetFactoryDefaults(False), String())
+                                Case "ControlPannel_01_03" : Return CType(f.ControlPannel_01_03.SetFactoryDefaults(False, True, False, True, False), String())
+                                Case "ControlPannel_01_03b" : Return CType(f.ControlPannel_01_03b.SetFactoryDefaults(False, True, False, False, True), String())
+                                Case "ControlPannel_03_01" : Return CType(f.ControlPannel_03_01.SetFactoryDefaults(False), String())
+                                Case "ControlPannel_03_03e" : Return CType(f.ControlPannel_03_03e.SetFactoryDefaults(False), String())
+                                Case "ControlPlate_04_01" : Return CType(f.ControlPlate_04_01.SetFactoryDefaults(False), String())
+                                Case "ControlPannel_05_01" : Return CType(f.ControlPannel_05_01.SetFactoryDefaults(False, True), String())
+                            End Select
+                            ' The relay panels load their defaults on screen; Getdata builds the image.
+                            Dim p As Object = f.Controls(panel)
+                            p.SetFactoryDefaults()
+                            p.Getdata()
+                            Return f.DisplayMemory
+                        End Function).Take(128).ToArray()
+        For i = 0 To If(id Is Nothing, -1, 3)
+            image(i) = id.Substring(i * 2, 2)
+        Next
+        Return image
     End Function
 
     ''' <summary>Writes 128 bytes, as hex pairs, in the format of Save to file.</summary>

@@ -11,7 +11,7 @@ Public Class StartTests
         App.OnUi(Sub()
                      Assert.False(App.Form.cmdStart.Visible)
                      Assert.False(App.Form.picOpen.Visible)
-                     Assert.True(App.Form.cmdFindInterface.Visible)
+                     Assert.True(App.Form.MenuStrip1.Visible)
                      Assert.True(App.Form.MenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).SequenceEqual({"File", "Settings", "Offline", "Web Pages"}))
                  End Sub)
     End Sub

@@ -1,30 +1,5 @@
 Public Class TypeSelectionTests
 
-    ''' <summary>The factory image of a panel, as its own code builds it.</summary>
-    Private Shared Function FactoryImage(ByVal panel As String) As String()
-        Return App.OnUi(Function()
-                            Dim f = App.Form
-                            Select Case panel
-                                Case "ControlPannel_01_01" : Return CType(f.ControlPannel_01_01.SetFactoryDefaults(False, True, False, False, False), String())
-                                Case "ControlPannel_01_01g" : Return CType(f.ControlPannel_01_01g.SetFactoryDefaults(False, True, False, False, False, False, False), String())
-                                Case "ControlPannel_01_01j" : Return CType(f.ControlPannel_01_01j.SetFactoryDefaults(False, True, False, True, False, True, False), String())
-                                Case "ControlPannel_01_01m" : Return CType(f.ControlPannel_01_01m.SetFactoryDefaults(False, True, False, True, False, False, False), String())
-                                Case "ControlPannel_01_02" : Return CType(f.ControlPannel_01_02.SetFactoryDefaults(False), String())
-                                Case "ControlPannel_01_03" : Return CType(f.ControlPannel_01_03.SetFactoryDefaults(False, True, False, True, False), String())
-                                Case "ControlPannel_01_03b" : Return CType(f.ControlPannel_01_03b.SetFactoryDefaults(False, True, False, False, True), String())
-                                Case "ControlPannel_03_01" : Return CType(f.ControlPannel_03_01.SetFactoryDefaults(False), String())
-                                Case "ControlPannel_03_03e" : Return CType(f.ControlPannel_03_03e.SetFactoryDefaults(False), String())
-                                Case "ControlPlate_04_01" : Return CType(f.ControlPlate_04_01.SetFactoryDefaults(False), String())
-                                Case "ControlPannel_05_01" : Return CType(f.ControlPannel_05_01.SetFactoryDefaults(False, True), String())
-                            End Select
-                            ' The relay panels load their defaults on screen; Getdata builds the image.
-                            Dim p As Object = f.Controls(panel)
-                            p.SetFactoryDefaults()
-                            p.Getdata()
-                            Return f.DisplayMemory
-                        End Function).Take(128).ToArray()
-    End Function
-
     <Theory>
     <InlineData("01303162", "ControlPannel_01_01", "DBI_01b", Nothing)>
     <InlineData("01303166", "ControlPannel_01_01", "DBI_01f", Nothing)>
@@ -45,12 +20,8 @@ Public Class TypeSelectionTests
     <InlineData("05303661", "ControlPannel_05_01", "GW_06a", "Type: Micro Gateway")>
     Public Sub LoadFromFileShowsThePanelOfTheImagesType(ByVal id As String, ByVal panel As String, ByVal version As String, ByVal type As String)
         App.Begin()
-        Dim image = FactoryImage(panel)
-        For i = 0 To 3
-            image(i) = id.Substring(i * 2, 2)
-        Next
         Dim path = App.NewFile("type.hex")
-        App.WriteImage(path, image)
+        App.WriteImage(path, App.FactoryImage(panel, id))
         App.Click(App.Form.Menu_LoadFromFile, path)
         App.OnUi(Sub()
                      Dim f = App.Form
