@@ -1,11 +1,11 @@
 #!/bin/bash
-# Installs what the build and the tests need (Mono, Xvfb, a C compiler), builds the program, the
+# Installs what the build and the tests need (Mono, Xvfb, xdotool, a C compiler), builds the program, the
 # stand-ins and the tests, and runs the tests under Mono inside xvfb-run.
 set -euo pipefail
 cd "$(dirname "$0")"
-if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v cc >/dev/null || ! command -v xauth >/dev/null; then
+if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null || ! command -v cc >/dev/null || ! command -v xauth >/dev/null || ! command -v xdotool >/dev/null; then
     apt-get update -qq
-    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth gcc libc6-dev >/dev/null
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-complete xvfb xauth xdotool gcc libc6-dev >/dev/null
 fi
 dotnet build tests/MisaNor.Tests.vbproj -nologo -v q
 cc -shared -fPIC -O2 -o tests/bin/Debug/net48/libptyserial.so stubs/ptyserial.c -ldl

@@ -168,6 +168,8 @@ Public Class DeviceTests
                      Assert.Equal(8, plate.nudLED_Illumination.Value)
                      Assert.Equal(4, plate.nudLED_Backlight.Value)
                      Assert.Equal("Device Type: Switching System Plate", App.Form.lblDeviceType.Text)
+                     Assert.True(plate.lbl_Instructions_3.Visible)
+                     Assert.StartsWith("Step 3", plate.lbl_Instructions_3.Text)
                      plate.nudPlateNumber.Value = 37
                      plate.nudLED_Backlight.Value = 9
                  End Sub)

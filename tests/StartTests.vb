@@ -12,6 +12,12 @@ Public Class StartTests
                      Assert.False(App.Form.cmdStart.Visible)
                      Assert.False(App.Form.picOpen.Visible)
                      Assert.True(App.Form.MenuStrip1.Visible)
+                     ' The Com port setup item stays disabled, as the designer leaves it; its dialog
+                     ' still builds with its picture.
+                     Assert.False(App.Form.ComPortSetupButton.Enabled)
+                     Using dialog As New Global.MisaNor.ComPortSetupScreen
+                         Assert.NotNull(dialog.BackgroundImage)
+                     End Using
                      Assert.True(App.Form.MenuStrip1.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).SequenceEqual({"File", "Settings", "Offline", "Web Pages"}))
                  End Sub)
     End Sub
