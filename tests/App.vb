@@ -171,6 +171,22 @@ Public Module App
         IO.File.Delete(IO.Path.Combine(WorkDir, "COM5"))
     End Sub
 
+    ''' <summary>
+    ''' Finds the interface. The button hides once an interface is found; each test shows it again,
+    ''' as a failed connection does, since its device is a new one.
+    ''' </summary>
+    Public Sub FindInterface()
+        OnUi(Sub() Form.cmdFindInterface.Visible = True)
+        Click(Form.cmdFindInterface)
+    End Sub
+
+    ''' <summary>File > Save to file into a new file of that name; returns the saved image.</summary>
+    Public Function Save(ByVal name As String) As String()
+        Dim path = NewFile(name)
+        Click(Form.Menu_SaveToFile, path)
+        Return ReadImage(path)
+    End Function
+
     ''' <summary>The path of a new file in the program's folder.</summary>
     Public Function NewFile(ByVal name As String) As String
         Dim path = IO.Path.Combine(WorkDir, name)

@@ -8,10 +8,9 @@ Public Class ControlsTests
     End Sub
 
     Private Shared Function SaveAndReload(ByVal name As String) As String()
-        Dim path = App.NewFile(name)
-        App.Click(App.Form.Menu_SaveToFile, path)
-        App.Click(App.Form.Menu_LoadFromFile, path)
-        Return App.ReadImage(path)
+        Dim image = App.Save(name)
+        App.Click(App.Form.Menu_LoadFromFile, IO.Path.Combine(App.WorkDir, name))
+        Return image
     End Function
 
     <Fact>

@@ -18,15 +18,6 @@ Public Class DeviceTests
         App.StartDevice(path)
     End Sub
 
-    ''' <summary>
-    ''' Finds the interface. The button hides once an interface is found; each test shows it again,
-    ''' as a failed connection does, since its device is a new one.
-    ''' </summary>
-    Private Shared Sub FindInterface()
-        App.OnUi(Sub() App.Form.cmdFindInterface.Visible = True)
-        App.Click(App.Form.cmdFindInterface)
-    End Sub
-
     Private Shared Function DeviceImage() As String()
         Return App.ReadImage(IO.Path.Combine(App.WorkDir, "device.hex"))
     End Function
@@ -35,18 +26,18 @@ Public Class DeviceTests
     Public Sub FindInterfaceWithOneDeviceNoneOrASystemProcessor()
         App.Begin()
         App.StopDevice()
-        FindInterface()
+        App.FindInterface()
         Assert.Equal({"Could not find a QS USB Interface, please ensure one is connected to this PC and try again."}, App.Messages)
 
         App.Messages.Clear()
         App.StartDevice(IO.Path.Combine(App.TestDir, "..", "..", "..", "..", "stubs", "LCMD_16-8.hex"), "*")
-        FindInterface()
+        App.FindInterface()
         Assert.Single(App.Messages)
         Assert.StartsWith("Warning, your QS USB Interface may be connected to a QS System Processor", App.Messages(0))
 
         App.Messages.Clear()
         DeviceWith("ControlPannel_02_06", "02303620")
-        FindInterface()
+        App.FindInterface()
         Assert.Equal({Found}, App.Messages)
         App.OnUi(Sub()
                      Assert.True(App.Form.cmdConnect.Enabled)
@@ -75,7 +66,7 @@ Public Class DeviceTests
     Public Sub ConnectToModuleShowsTheUnitsPanel(ByVal panel As String, ByVal id As String)
         App.Begin()
         DeviceWith(panel, id)
-        FindInterface()
+        App.FindInterface()
         App.Click(App.Form.cmdConnect)
         Assert.Equal({Found, "Data successfully read from unit."}, App.Messages)
         App.OnUi(Sub()
@@ -90,7 +81,7 @@ Public Class DeviceTests
     Public Sub ConnectToAModuleOfNoKnownTypeShowsNothing()
         App.Begin()
         DeviceWith("ControlPannel_02_06", "09090909")
-        FindInterface()
+        App.FindInterface()
         App.Click(App.Form.cmdConnect)
         Assert.Equal({Found}, App.Messages)
         App.OnUi(Sub()
@@ -103,7 +94,7 @@ Public Class DeviceTests
     Public Sub WriteSendsThePanelsSettingsAndRefusesAUnitOfAnotherType()
         App.Begin()
         DeviceWith("ControlPannel_02_06", "02303620")
-        FindInterface()
+        App.FindInterface()
         App.Click(App.Form.cmdConnect)
         App.OnUi(Sub() App.Form.ControlPannel_02_06._8WayTickBox2.Status = 6)
         App.Click(App.Form.cmdWrite)
@@ -121,7 +112,7 @@ Public Class DeviceTests
     Public Sub SetupNextModuleGivesTheNextRelayModuleTheNextAddress()
         App.Begin()
         DeviceWith("ControlPannel_02_06", "02303620")
-        FindInterface()
+        App.FindInterface()
         App.Click(App.Form.cmdConnect)
         App.Click(App.Form.cmdWrite)
         Dim p = App.Form.ControlPannel_02_06
@@ -142,7 +133,7 @@ Public Class DeviceTests
         Dim path = App.NewFile("dimmer.hex")
         App.WriteImage(path, image)
         App.StartDevice(path)
-        FindInterface()
+        App.FindInterface()
         App.Click(App.Form.cmdConnect)
         App.Click(App.Form.cmdWrite)
         Dim p = App.Form.ControlPannel_01_01
@@ -159,7 +150,7 @@ Public Class DeviceTests
     Public Sub ConnectToPlateReadsAndWritesThePlatesSettings()
         App.Begin()
         DeviceWith("ControlPlate_04_01", "04303120")
-        FindInterface()
+        App.FindInterface()
         App.Click(App.Form.cmdConnectToPlate)
         Dim plate = App.Form.ControlPlate_04_01
         App.Click(plate.cmdStart)
@@ -184,7 +175,7 @@ Public Class DeviceTests
     Public Sub ReadQS200OutputBusShowsTheBusTrafficUnlessTheInterfaceIsTooOld()
         App.Begin()
         DeviceWith("ControlPannel_02_06", "02303620")
-        FindInterface()
+        App.FindInterface()
         App.Click(App.Form.ReadQS200OutputBusToolStripMenuItem)
         Assert.Equal("Please ensure your QS USB Interface is connected to the System QS200 ouput bus", App.Messages.Last())
         Dim bus = App.Form.ControlPannel_QS200Output1

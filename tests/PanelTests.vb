@@ -11,12 +11,6 @@ Public Class PanelTests
         App.StopDevice()
     End Sub
 
-    Private Shared Function Save(ByVal name As String) As String()
-        Dim path = App.NewFile(name)
-        App.Click(App.Form.Menu_SaveToFile, path)
-        Return App.ReadImage(path)
-    End Function
-
     <Theory>
     <InlineData("ControlPannel_01_01", "01303162", "Output1Zone", "5", 52, "05")>
     <InlineData("ControlPannel_01_01g", "01303167", "Output1Zone", "6", 52, "06")>
@@ -41,21 +35,20 @@ Public Class PanelTests
         ' The dimmers of the 01_01 kinds read the unit while they save.
         If panel.StartsWith("ControlPannel_01_01") Then
             App.StartDevice(path)
-            App.OnUi(Sub() App.Form.cmdFindInterface.Visible = True)
-            App.Click(App.Form.cmdFindInterface)
+            App.FindInterface()
         End If
         App.Click(App.Form.Menu_LoadFromFile, path)
-        Dim before = Save("before.hex")
+        Dim before = App.Save("before.hex")
         Dim p = App.Form.Controls(panel)
         Dim c = CType(p.GetType().GetProperty(control, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(p), Control)
         Dim shown As Func(Of String) = Function() CStr(CallByName(c, If(TypeOf c Is RadioButton, "Checked", "Value"), CallType.Get))
         App.OnUi(Sub() CallByName(c, If(TypeOf c Is RadioButton, "Checked", "Value"), CallType.Let, value))
-        Dim after = Save("after.hex")
+        Dim after = App.Save("after.hex")
         Assert.Equal({index}, Enumerable.Range(0, 128).Where(Function(i) before(i) <> after(i)))
         Assert.Equal(saved, after(index))
         App.Click(App.Form.Menu_LoadFromFile, IO.Path.Combine(App.WorkDir, "after.hex"))
         App.OnUi(Sub() Assert.Equal(value, shown()))
-        Assert.Equal(after, Save("again.hex"))
+        Assert.Equal(after, App.Save("again.hex"))
     End Sub
 
 End Class
