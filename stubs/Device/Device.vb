@@ -103,8 +103,15 @@ Module Device
 
     Private Sub Send(ByVal reply As String)
         Dim bytes = Text.Encoding.ASCII.GetBytes(reply)
+        Send(bytes, bytes.Length)
+    End Sub
+
+    ''' <summary>
+    ''' Puts the first count bytes on the line; the answers and the bus thread take turns.
+    ''' </summary>
+    Private Sub Send(ByVal bytes As Byte(), ByVal count As Integer)
         SyncLock WriteLock
-            write(Master, bytes, New IntPtr(bytes.Length))
+            write(Master, bytes, New IntPtr(count))
         End SyncLock
     End Sub
 
@@ -114,11 +121,7 @@ Module Device
         Do
             Dim n = input.Read(buf, 0, buf.Length)
             If n <= 0 Then Exit Sub
-            Dim chunk(n - 1) As Byte
-            Array.Copy(buf, chunk, n)
-            SyncLock WriteLock
-                write(Master, chunk, New IntPtr(n))
-            End SyncLock
+            Send(buf, n)
         Loop
     End Sub
 
