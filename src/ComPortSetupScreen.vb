@@ -26,9 +26,9 @@ Public Class ComPortSetupScreen
         'use this to make default port selection
 
         Dim intIndex As Object
-        ' FindString matches by prefix and returns -1 when no item starts with the saved name. The
+        ' FindStringExact matches the whole name and returns -1 when no item equals the saved name. The
         ' index is used into PortsList, which holds the same items in the same order.
-        intIndex = PortNameList.FindString(My.Settings.ComportName)
+        intIndex = PortNameList.FindStringExact(My.Settings.ComportName)
         If intIndex = CInt(-1) Then
             'nothing found - do nothing
 
