@@ -56,6 +56,7 @@ TryAgain:
             If strAnswer = vbYes Then
                 GoTo TryAgain
             End If
+            Return False
         End If
 
 
