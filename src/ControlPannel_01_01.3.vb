@@ -2009,6 +2009,7 @@ Partial Public Class ControlPannel_01_01
         End Select
 
 
+        Return True
     End Function
 
 End Class
