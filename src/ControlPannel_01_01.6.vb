@@ -19,6 +19,7 @@ Partial Public Class ControlPannel_01_01
             ' Setting Value from code does not raise Scroll, so this does not run the off handler.
             ' That is why the off label is written here directly.
             vsbOP1RelayOffLevel.Value = vsbOP1RelayOnLevel.Value
+            intHexRelay1Off = intHexRelay1On
             lblOP1RelayOffLevel.Text = intHexRelay1On
         End If
     End Sub
@@ -33,6 +34,7 @@ Partial Public Class ControlPannel_01_01
         lblOP2RelayOnLevel.Text = intHexRelay2On
         If vsbOP2RelayOffLevel.Value < vsbOP2RelayOnLevel.Value Then
             vsbOP2RelayOffLevel.Value = vsbOP2RelayOnLevel.Value
+            intHexRelay2Off = intHexRelay2On
             lblOP2RelayOffLevel.Text = intHexRelay2On
         End If
     End Sub
@@ -45,6 +47,7 @@ Partial Public Class ControlPannel_01_01
         lblOP3RelayOnLevel.Text = intHexRelay3On
         If vsbOP3RelayOffLevel.Value < vsbOP3RelayOnLevel.Value Then
             vsbOP3RelayOffLevel.Value = vsbOP3RelayOnLevel.Value
+            intHexRelay3Off = intHexRelay3On
             lblOP3RelayOffLevel.Text = intHexRelay3On
         End If
     End Sub
@@ -57,6 +60,7 @@ Partial Public Class ControlPannel_01_01
         lblOP4RelayOnLevel.Text = intHexRelay4On
         If vsbOP4RelayOffLevel.Value < vsbOP4RelayOnLevel.Value Then
             vsbOP4RelayOffLevel.Value = vsbOP4RelayOnLevel.Value
+            intHexRelay4Off = intHexRelay4On
             lblOP4RelayOffLevel.Text = intHexRelay4On
         End If
     End Sub
@@ -72,6 +76,7 @@ Partial Public Class ControlPannel_01_01
         ' the new off level.
         If vsbOP1RelayOnLevel.Value > vsbOP1RelayOffLevel.Value Then
             vsbOP1RelayOnLevel.Value = vsbOP1RelayOffLevel.Value
+            intHexRelay1On = intHexRelay1Off
 
             lblOP1RelayOnLevel.Text = intHexRelay1Off
         End If
@@ -85,6 +90,7 @@ Partial Public Class ControlPannel_01_01
         lblOP2RelayOffLevel.Text = intHexRelay2Off
         If vsbOP2RelayOnLevel.Value > vsbOP2RelayOffLevel.Value Then
             vsbOP2RelayOnLevel.Value = vsbOP2RelayOffLevel.Value
+            intHexRelay2On = intHexRelay2Off
 
             lblOP2RelayOnLevel.Text = intHexRelay2Off
         End If
@@ -98,6 +104,7 @@ Partial Public Class ControlPannel_01_01
         lblOP3RelayOffLevel.Text = intHexRelay3Off
         If vsbOP3RelayOnLevel.Value > vsbOP3RelayOffLevel.Value Then
             vsbOP3RelayOnLevel.Value = vsbOP3RelayOffLevel.Value
+            intHexRelay3On = intHexRelay3Off
             lblOP3RelayOnLevel.Text = intHexRelay3Off
         End If
     End Sub
@@ -110,6 +117,7 @@ Partial Public Class ControlPannel_01_01
         lblOP4RelayOffLevel.Text = intHexRelay4Off
         If vsbOP4RelayOnLevel.Value > vsbOP4RelayOffLevel.Value Then
             vsbOP4RelayOnLevel.Value = vsbOP4RelayOffLevel.Value
+            intHexRelay4On = intHexRelay4Off
             lblOP4RelayOnLevel.Text = intHexRelay4Off
         End If
     End Sub
