@@ -19,6 +19,7 @@ Partial Public Class ControlPannel_01_01g
             ' would sit above the on level. Moving the off bar to the on bar keeps the off level
             ' at or below the on level.
             vsbOP1RelayOffLevel.Value = vsbOP1RelayOnLevel.Value
+            intHexRelay1Off = intHexRelay1On
             ' Setting Value from code does not raise Scroll, so the off label is written here and
             ' shows the on level.
             lblOP1RelayOffLevel.Text = intHexRelay1On
@@ -36,6 +37,7 @@ Partial Public Class ControlPannel_01_01g
         'if the on level is set above the off level, set the off level to the on level
         If vsbOP2RelayOffLevel.Value < vsbOP2RelayOnLevel.Value Then
             vsbOP2RelayOffLevel.Value = vsbOP2RelayOnLevel.Value
+            intHexRelay2Off = intHexRelay2On
             lblOP2RelayOffLevel.Text = intHexRelay2On
         End If
 
@@ -51,6 +53,7 @@ Partial Public Class ControlPannel_01_01g
         'if the on level is set above the off level, set the off level to the on level
         If vsbOP3RelayOffLevel.Value < vsbOP3RelayOnLevel.Value Then
             vsbOP3RelayOffLevel.Value = vsbOP3RelayOnLevel.Value
+            intHexRelay3Off = intHexRelay3On
             lblOP3RelayOffLevel.Text = intHexRelay3On
         End If
 
@@ -66,6 +69,7 @@ Partial Public Class ControlPannel_01_01g
         'if the on level is set above the off level, set the off level to the on level
         If vsbOP4RelayOffLevel.Value < vsbOP4RelayOnLevel.Value Then
             vsbOP4RelayOffLevel.Value = vsbOP4RelayOnLevel.Value
+            intHexRelay4Off = intHexRelay4On
             lblOP4RelayOffLevel.Text = intHexRelay4On
         End If
 
@@ -82,6 +86,7 @@ Partial Public Class ControlPannel_01_01g
         'if the off level is set below the on level, set the on level to the off level
         If vsbOP1RelayOnLevel.Value > vsbOP1RelayOffLevel.Value Then
             vsbOP1RelayOnLevel.Value = vsbOP1RelayOffLevel.Value
+            intHexRelay1On = intHexRelay1Off
             ' Scroll is not raised for the on bar moved from code, so its label is written here
             ' and shows the off level.
             lblOP1RelayOnLevel.Text = intHexRelay1Off
@@ -99,6 +104,7 @@ Partial Public Class ControlPannel_01_01g
         'if the off level is set below the on level, set the on level to the off level
         If vsbOP2RelayOnLevel.Value > vsbOP2RelayOffLevel.Value Then
             vsbOP2RelayOnLevel.Value = vsbOP2RelayOffLevel.Value
+            intHexRelay2On = intHexRelay2Off
             lblOP2RelayOnLevel.Text = intHexRelay2Off
         End If
 
@@ -114,6 +120,7 @@ Partial Public Class ControlPannel_01_01g
         'if the off level is set below the on level, set the on level to the off level
         If vsbOP3RelayOnLevel.Value > vsbOP3RelayOffLevel.Value Then
             vsbOP3RelayOnLevel.Value = vsbOP3RelayOffLevel.Value
+            intHexRelay3On = intHexRelay3Off
             lblOP3RelayOnLevel.Text = intHexRelay3Off
         End If
 
@@ -129,6 +136,7 @@ Partial Public Class ControlPannel_01_01g
         'if the off level is set below the on level, set the on level to the off level
         If vsbOP4RelayOnLevel.Value > vsbOP4RelayOffLevel.Value Then
             vsbOP4RelayOnLevel.Value = vsbOP4RelayOffLevel.Value
+            intHexRelay4On = intHexRelay4Off
             lblOP4RelayOnLevel.Text = intHexRelay4Off
         End If
 
