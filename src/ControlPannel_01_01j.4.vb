@@ -958,5 +958,6 @@ Partial Public Class ControlPannel_01_01j
         ' Cleared on every load, whatever the unit data holds.
         chk_ForceMatchChan1.Checked = False
 
+        Return True
     End Function
 End Class
