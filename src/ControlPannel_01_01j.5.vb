@@ -698,7 +698,7 @@ Partial Public Class ControlPannel_01_01j
 
         ' The radio choices were read before this call and are reapplied after it, so they take
         ' precedence over whatever the reload sets.
-        Call SetFactoryDefaults(True, bolTwinRelay, bolTwinPWM, bolQuad, bol4RelayChan, bolTwinFluorescent, False)
+        Call SetFactoryDefaults(True, bolTwinRelay, bolTwinPWM, bolQuad, False, bol4RelayChan, bolTwinFluorescent)
         ' When the device is not a twin type, these flags are False and 1-10 and DALI are
         ' selected.
         If bolTwinRelayOP1 Then
