@@ -15,6 +15,7 @@ Partial Public Class ControlPannel_01_01j
         ' smaller Value here is a higher level.
         If vsbOP1RelayOffLevel.Value < vsbOP1RelayOnLevel.Value Then
             vsbOP1RelayOffLevel.Value = vsbOP1RelayOnLevel.Value
+            intHexRelay1Off = intHexRelay1On
             ' Setting Value in code does not raise Scroll, so the off bar's own handler does not
             ' run. Its label is written here with the shared level instead.
             lblOP1RelayOffLevel.Text = intHexRelay1On
@@ -28,6 +29,7 @@ Partial Public Class ControlPannel_01_01j
 
         If vsbOP2RelayOffLevel.Value < vsbOP2RelayOnLevel.Value Then
             vsbOP2RelayOffLevel.Value = vsbOP2RelayOnLevel.Value
+            intHexRelay2Off = intHexRelay2On
             lblOP2RelayOffLevel.Text = intHexRelay2On
         End If
 
@@ -39,6 +41,7 @@ Partial Public Class ControlPannel_01_01j
 
         If vsbOP3RelayOffLevel.Value < vsbOP3RelayOnLevel.Value Then
             vsbOP3RelayOffLevel.Value = vsbOP3RelayOnLevel.Value
+            intHexRelay3Off = intHexRelay3On
             lblOP3RelayOffLevel.Text = intHexRelay3On
         End If
 
@@ -50,6 +53,7 @@ Partial Public Class ControlPannel_01_01j
 
         If vsbOP4RelayOffLevel.Value < vsbOP4RelayOnLevel.Value Then
             vsbOP4RelayOffLevel.Value = vsbOP4RelayOnLevel.Value
+            intHexRelay4Off = intHexRelay4On
             lblOP4RelayOffLevel.Text = intHexRelay4On
         End If
 
@@ -66,6 +70,7 @@ Partial Public Class ControlPannel_01_01j
         ' Same inversion as the on-level handler: a larger Value here is a lower level.
         If vsbOP1RelayOnLevel.Value > vsbOP1RelayOffLevel.Value Then
             vsbOP1RelayOnLevel.Value = vsbOP1RelayOffLevel.Value
+            intHexRelay1On = intHexRelay1Off
             ' Written here because the assignment above does not raise the on bar's Scroll event.
             lblOP1RelayOnLevel.Text = intHexRelay1Off
         End If
@@ -78,6 +83,7 @@ Partial Public Class ControlPannel_01_01j
 
         If vsbOP2RelayOnLevel.Value > vsbOP2RelayOffLevel.Value Then
             vsbOP2RelayOnLevel.Value = vsbOP2RelayOffLevel.Value
+            intHexRelay2On = intHexRelay2Off
             lblOP2RelayOnLevel.Text = intHexRelay2Off
         End If
 
@@ -89,6 +95,7 @@ Partial Public Class ControlPannel_01_01j
 
         If vsbOP3RelayOnLevel.Value > vsbOP3RelayOffLevel.Value Then
             vsbOP3RelayOnLevel.Value = vsbOP3RelayOffLevel.Value
+            intHexRelay3On = intHexRelay3Off
             lblOP3RelayOnLevel.Text = intHexRelay3Off
         End If
 
@@ -100,6 +107,7 @@ Partial Public Class ControlPannel_01_01j
 
         If vsbOP4RelayOnLevel.Value > vsbOP4RelayOffLevel.Value Then
             vsbOP4RelayOnLevel.Value = vsbOP4RelayOffLevel.Value
+            intHexRelay4On = intHexRelay4Off
             lblOP4RelayOnLevel.Text = intHexRelay4Off
         End If
 
