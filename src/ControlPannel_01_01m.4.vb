@@ -163,7 +163,6 @@ Partial Public Class ControlPannel_01_01m
                     '//sent to merlin
                     TabControl1.TabPages.Clear()
                     TabControl1.TabPages.Add(MisaNor.TabStore_01_01m_0)
-                    TabControl1.TabPages.Add(MisaNor.TabStore_01_01m_1)
                     TabControl1.TabPages.Add(MisaNor.TabStore_01_01m_2)
 
                 Else
@@ -1518,6 +1517,7 @@ Partial Public Class ControlPannel_01_01m
         '//Force match checkboxes to uncheck
         chk_ForceMatchChan1.Checked = False
 
+        Return True
     End Function
 
 
