@@ -17,6 +17,7 @@ Partial Public Class ControlPannel_01_01m
             ' Setting Value in code raises ValueChanged but not Scroll. The off bar's own Scroll
             ' handler does not run here, so the two handlers cannot call each other in a loop.
             vsbOP1RelayOffLevel.Value = vsbOP1RelayOnLevel.Value
+            intHexRelay1Off = intHexRelay1On
             ' The label is written here because the off bar's handler does not run to refresh it.
             lblOP1RelayOffLevel.Text = intHexRelay1On
         End If
@@ -26,6 +27,7 @@ Partial Public Class ControlPannel_01_01m
         lblOP2RelayOnLevel.Text = intHexRelay2On
         If vsbOP2RelayOffLevel.Value < vsbOP2RelayOnLevel.Value Then
             vsbOP2RelayOffLevel.Value = vsbOP2RelayOnLevel.Value
+            intHexRelay2Off = intHexRelay2On
             lblOP2RelayOffLevel.Text = intHexRelay2On
         End If
     End Sub
@@ -34,6 +36,7 @@ Partial Public Class ControlPannel_01_01m
         lblOP3RelayOnLevel.Text = intHexRelay3On
         If vsbOP3RelayOffLevel.Value < vsbOP3RelayOnLevel.Value Then
             vsbOP3RelayOffLevel.Value = vsbOP3RelayOnLevel.Value
+            intHexRelay3Off = intHexRelay3On
             lblOP3RelayOffLevel.Text = intHexRelay3On
         End If
     End Sub
@@ -42,6 +45,7 @@ Partial Public Class ControlPannel_01_01m
         lblOP4RelayOnLevel.Text = intHexRelay4On
         If vsbOP4RelayOffLevel.Value < vsbOP4RelayOnLevel.Value Then
             vsbOP4RelayOffLevel.Value = vsbOP4RelayOnLevel.Value
+            intHexRelay4Off = intHexRelay4On
             lblOP4RelayOffLevel.Text = intHexRelay4On
         End If
     End Sub
@@ -56,6 +60,7 @@ Partial Public Class ControlPannel_01_01m
         ' 55) moves the on bar to Value 40, so both read 60.
         If vsbOP1RelayOnLevel.Value > vsbOP1RelayOffLevel.Value Then
             vsbOP1RelayOnLevel.Value = vsbOP1RelayOffLevel.Value
+            intHexRelay1On = intHexRelay1Off
             lblOP1RelayOnLevel.Text = intHexRelay1Off
         End If
     End Sub
@@ -64,6 +69,7 @@ Partial Public Class ControlPannel_01_01m
         lblOP2RelayOffLevel.Text = intHexRelay2Off
         If vsbOP2RelayOnLevel.Value > vsbOP2RelayOffLevel.Value Then
             vsbOP2RelayOnLevel.Value = vsbOP2RelayOffLevel.Value
+            intHexRelay2On = intHexRelay2Off
             lblOP2RelayOnLevel.Text = intHexRelay2Off
         End If
     End Sub
@@ -72,6 +78,7 @@ Partial Public Class ControlPannel_01_01m
         lblOP3RelayOffLevel.Text = intHexRelay3Off
         If vsbOP3RelayOnLevel.Value > vsbOP3RelayOffLevel.Value Then
             vsbOP3RelayOnLevel.Value = vsbOP3RelayOffLevel.Value
+            intHexRelay3On = intHexRelay3Off
             lblOP3RelayOnLevel.Text = intHexRelay3Off
         End If
     End Sub
@@ -80,6 +87,7 @@ Partial Public Class ControlPannel_01_01m
         lblOP4RelayOffLevel.Text = intHexRelay4Off
         If vsbOP4RelayOnLevel.Value > vsbOP4RelayOffLevel.Value Then
             vsbOP4RelayOnLevel.Value = vsbOP4RelayOffLevel.Value
+            intHexRelay4On = intHexRelay4Off
             lblOP4RelayOnLevel.Text = intHexRelay4Off
         End If
     End Sub
