@@ -27,6 +27,11 @@ Public Class ControlPannel_01_03b
     Dim strChan6Max As String = "FF"
     Dim strChan7Max As String = "FF"
     Dim strChan8Max As String = "FF"
+
+    ''' <summary>
+    ''' True while UpdateDimmingRangeCheckBoxes is setting preset boxes from the current levels.
+    ''' </summary>
+    Dim bolSyncingPresets As Boolean = False
 #End Region
 
 #Region " User Control Utilities "
@@ -859,6 +864,9 @@ Public Class ControlPannel_01_03b
     ''' </summary>
     Private Sub UpdateDimmingRangeCheckBoxes()
 
+        Dim bolWasSyncing As Boolean = bolSyncingPresets
+        bolSyncingPresets = True
+
         'Load Channel 1
         If hsbMin1.Value = 0 And hsbMax1.Value = 255 Then chk_0Per_1.Checked = True Else chk_0Per_1.Checked = False
         If hsbMin1.Value = 86 And hsbMax1.Value = 255 Then chk_1Per_1.Checked = True Else chk_1Per_1.Checked = False
@@ -899,6 +907,8 @@ Public Class ControlPannel_01_03b
         If hsbMin8.Value = 0 And hsbMax8.Value = 255 Then chk_0Per_8.Checked = True Else chk_0Per_8.Checked = False
         If hsbMin8.Value = 86 And hsbMax8.Value = 255 Then chk_1Per_8.Checked = True Else chk_1Per_8.Checked = False
         If hsbMin8.Value = 126 And hsbMax8.Value = 255 Then chk_3Per_8.Checked = True Else chk_3Per_8.Checked = False
+
+        bolSyncingPresets = bolWasSyncing
 
     End Sub
 
@@ -988,8 +998,9 @@ Public Class ControlPannel_01_03b
 
             ' chkAllLevelsSame reads "Allow outputs to be different", so unchecked means all
             ' outputs are linked. Each box ticked here raises this same handler for its own
-            ' output. Boxes that are already ticked raise nothing.
-            If chkAllLevelsSame.Checked = False Then
+            ' output. Boxes that are already ticked raise nothing. Boxes ticked only to reflect
+            ' current levels do not spread their preset to the other outputs.
+            If chkAllLevelsSame.Checked = False AndAlso Not bolSyncingPresets Then
                 chk_1Per_1.Checked = True
                 chk_1Per_2.Checked = True
                 chk_1Per_3.Checked = True
@@ -1053,7 +1064,7 @@ Public Class ControlPannel_01_03b
 
             End Select
 
-            If chkAllLevelsSame.Checked = False Then
+            If chkAllLevelsSame.Checked = False AndAlso Not bolSyncingPresets Then
                 chk_3Per_1.Checked = True
                 chk_3Per_2.Checked = True
                 chk_3Per_3.Checked = True
@@ -1113,7 +1124,7 @@ Public Class ControlPannel_01_03b
 
             End Select
 
-            If chkAllLevelsSame.Checked = False Then
+            If chkAllLevelsSame.Checked = False AndAlso Not bolSyncingPresets Then
                 chk_0Per_1.Checked = True
                 chk_0Per_2.Checked = True
                 chk_0Per_3.Checked = True

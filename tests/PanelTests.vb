@@ -51,4 +51,17 @@ Public Class PanelTests
         Assert.Equal(after, App.Save("again.hex"))
     End Sub
 
+    <Fact>
+    Public Sub ShowingTheDsiDaliPanelKeepsEachOutputsLoadedLevels()
+        App.Begin()
+        Dim image = App.FactoryImage("ControlPannel_01_03b", "01303362")
+        Dim path = App.NewFile("levels.hex")
+        App.WriteImage(path, image)
+        App.Click(App.Form.Menu_LoadFromFile, path)
+        image(33) = "56"
+        App.WriteImage(path, image)
+        App.Click(App.Form.Menu_LoadFromFile, path)
+        Assert.Equal(image, App.Save("levels-saved.hex"))
+    End Sub
+
 End Class
