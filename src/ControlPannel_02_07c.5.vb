@@ -246,17 +246,16 @@ Partial Public Class ControlPannel_02_07c
             ' overflow Int16 itself.
             Dim Temp_Int16 As Int16 = CShort(Relay_DMX_Address_1.Value)
             ' One Try covers all seven writes, and setting a NumericUpDown Value outside its
-            ' Minimum and Maximum throws. The first address that falls out of range ends the run
-            ' without any message. The relays before it take their new addresses, while that relay
-            ' and the ones after it keep their old values.
+            ' Minimum and Maximum throws. Each address is therefore capped at its control's
+            ' Maximum, so every relay is updated even when relay 1 sits near the top of the range.
             Try
-                Relay_DMX_Address_2.Value = Temp_Int16 + 1
-                Relay_DMX_Address_3.Value = Temp_Int16 + 2
-                Relay_DMX_Address_4.Value = Temp_Int16 + 3
-                Relay_DMX_Address_5.Value = Temp_Int16 + 4
-                Relay_DMX_Address_6.Value = Temp_Int16 + 5
-                Relay_DMX_Address_7.Value = Temp_Int16 + 6
-                Relay_DMX_Address_8.Value = Temp_Int16 + 7
+                Relay_DMX_Address_2.Value = Math.Min(Temp_Int16 + 1, Relay_DMX_Address_2.Maximum)
+                Relay_DMX_Address_3.Value = Math.Min(Temp_Int16 + 2, Relay_DMX_Address_3.Maximum)
+                Relay_DMX_Address_4.Value = Math.Min(Temp_Int16 + 3, Relay_DMX_Address_4.Maximum)
+                Relay_DMX_Address_5.Value = Math.Min(Temp_Int16 + 4, Relay_DMX_Address_5.Maximum)
+                Relay_DMX_Address_6.Value = Math.Min(Temp_Int16 + 5, Relay_DMX_Address_6.Maximum)
+                Relay_DMX_Address_7.Value = Math.Min(Temp_Int16 + 6, Relay_DMX_Address_7.Maximum)
+                Relay_DMX_Address_8.Value = Math.Min(Temp_Int16 + 7, Relay_DMX_Address_8.Maximum)
             Catch ex As Exception
             End Try
         End If
