@@ -676,6 +676,7 @@ Partial Public Class ControlPannel_03_01
                 End Select
         End Select
 
+        Return True
     End Function
 
 End Class
