@@ -49,6 +49,7 @@ Public Class ControlPannel_05_01
         End If
 
 
+        Return True
     End Function
     Public Function GetData() As Boolean
         Dim Data(127) As String
