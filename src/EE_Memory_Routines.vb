@@ -55,14 +55,20 @@ parse:
         intChecksum = intDataLength  ' Start computing the checksum
         strData = strData.Substring(2)  ' Move ahead 2 characters
 
-        intDataOffset = Convert.ToInt32(strData.Substring(0, 4), 16)  ' Convert the EE Address location
-        intChecksum += Convert.ToInt32(strData.Substring(0, 2), 16)  ' Add to checksum
-        intChecksum += Convert.ToInt32(strData.Substring(2, 2), 16)  ' Add to checksum
-        strData = strData.Substring(4)  ' Move ahead 4 characters
+        Try
+            intDataOffset = Convert.ToInt32(strData.Substring(0, 4), 16)  ' Convert the EE Address location
+            intChecksum += Convert.ToInt32(strData.Substring(0, 2), 16)  ' Add to checksum
+            intChecksum += Convert.ToInt32(strData.Substring(2, 2), 16)  ' Add to checksum
+            strData = strData.Substring(4)  ' Move ahead 4 characters
 
-        strRecordType = strData.Substring(0, 2)
-        intChecksum += Convert.ToInt32(strData.Substring(0, 2), 16) ' Add to checksum
-        strData = strData.Substring(2)  ' Move ahead 2 characters
+            strRecordType = strData.Substring(0, 2)
+            intChecksum += Convert.ToInt32(strData.Substring(0, 2), 16) ' Add to checksum
+            strData = strData.Substring(2)  ' Move ahead 2 characters
+        Catch ex As ArgumentException
+            Return False
+        Catch ex As FormatException
+            Return False
+        End Try
 
         ' ---------------------------------------------------------------------------------
         ' end of first 11 characters.  Now convert data to array.  Variable a will be the
@@ -86,21 +92,33 @@ parse:
                 End If
         End Select
 
-        For u = 0 To intDataLength - 1
+        Try
+            For u = 0 To intDataLength - 1
 
-            objTemp = strData.Substring(0, 2)
-            ' Stores the raw two-character hex text, not a number.
-            strTempMemory(intDataOffset + u) = CStr(objTemp)
-            intChecksum += Convert.ToInt32(CStr(objTemp), 16)  ' Keep running tally of checksum
-            strData = strData.Substring(2)  ' Move ahead 2 characters
-        Next
+                objTemp = strData.Substring(0, 2)
+                ' Stores the raw two-character hex text, not a number.
+                strTempMemory(intDataOffset + u) = CStr(objTemp)
+                intChecksum += Convert.ToInt32(CStr(objTemp), 16)  ' Keep running tally of checksum
+                strData = strData.Substring(2)  ' Move ahead 2 characters
+            Next
+        Catch ex As ArgumentException
+            Return False
+        Catch ex As FormatException
+            Return False
+        End Try
 
         ' ---------------------------------------------------------------------------------
         ' end of conversion of data record to array.  Next step is to validate the checksum
         ' ---------------------------------------------------------------------------------
 
-        objTemp = ((256 - (intChecksum Mod 256)) Mod 256) - Convert.ToInt32(strData.Substring(0, 2), 16)
-        strData = strData.Substring(2)  ' Move ahead 2 characters
+        Try
+            objTemp = ((256 - (intChecksum Mod 256)) Mod 256) - Convert.ToInt32(strData.Substring(0, 2), 16)
+            strData = strData.Substring(2)  ' Move ahead 2 characters
+        Catch ex As ArgumentException
+            Return False
+        Catch ex As FormatException
+            Return False
+        End Try
 
         ' Zero means the stored checksum equals the two's complement of the low byte of the sum.
         ' For example, a sum of 0x3C0 has low byte 0xC0 and needs a checksum of 0x40.

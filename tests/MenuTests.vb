@@ -44,6 +44,12 @@ Public Class MenuTests
         IO.File.WriteAllText(path, ":1000000002303620FF00FFFFFFFFFFFFFFFFFFFF74" & vbCrLf & ":00000001FF" & vbCrLf)
         App.Click(App.Form.Menu_LoadFromFile, path)
         Assert.Equal({"File does not contain valid data, please try another file."}, App.Messages)
+
+        ' A file that ends inside a record.
+        IO.File.WriteAllText(path, ":1000000002303620FF")
+        App.Click(App.Form.Menu_LoadFromFile, path)
+        Assert.Equal(2, App.Messages.Count)
+        Assert.Equal(App.Messages(0), App.Messages(1))
     End Sub
 
     <Fact>
