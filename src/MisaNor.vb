@@ -274,9 +274,8 @@ try_again:
             My.Settings.SaveDirectoy = System.IO.Path.GetDirectoryName(strFileName)
             'create file name and open file
             Dim sw As System.IO.StreamWriter
-            ' File.CreateText creates the file, replacing any existing one, before the type check.
-            ' If GetData fails, the file is closed with no records in it.
-            sw = System.IO.File.CreateText(strFileName)
+            ' File.CreateText creates the file, replacing any existing one, after the type check.
+            ' If GetData fails, no file is created or changed.
             Dim intMemorySize As Integer
 
             intMemorySize = 128
@@ -285,9 +284,9 @@ try_again:
             bolComeplete = TypeSelection.GetData()
             If bolComeplete = False Then
                 Call MessageBox.Show("Save to file failed, unit type not reconised.", "Zendarex Systems Ltd.", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                sw.Close()
                 Exit Sub
             End If
+            sw = System.IO.File.CreateText(strFileName)
 
             ' With 128 bytes this writes (128 / 16) - 1 + 1 = 8 records of 16 bytes, covering
             ' DisplayMemory(0) to DisplayMemory(127).
@@ -662,6 +661,12 @@ try_again:
                 If m = Windows.Forms.DialogResult.Yes Then
                     Call ControlPannel_03_01.SetFactoryDefaults(True)
                 End If
+            Case "Type: LCMC 16-8 Relay"
+                Dim m
+                m = MessageBox.Show("Are you sure you want to reset all settings back to factory defaults?", "Zendarex Systems Ltd.", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                If m = Windows.Forms.DialogResult.Yes Then
+                    Call controlPannel_02_07c.SetFactoryDefaults()
+                End If
         End Select
 
     End Sub
@@ -673,7 +678,7 @@ try_again:
         Dim NewAddress As Integer = 1
         Dim Start_Up_Wizard_Name As String
 
-        Start_Up_Wizard_Name = DisplayMemory(0) & UnitMemory(1) & UnitMemory(2) & UnitMemory(3)
+        Start_Up_Wizard_Name = UnitMemory(0) & UnitMemory(1) & UnitMemory(2) & UnitMemory(3)
         Select Case Start_Up_Wizard_Name
             Case Is = "02303620"
                 ' The next address is taken from the panel before the unit is read again, because
@@ -783,7 +788,7 @@ try_again:
                 Case Is = "01303162"
                     ' For these two types, byte 12 must read as non-zero, otherwise the error path
                     ' is taken.
-                    If UnitMemory(12) <> 0 Then
+                    If Convert.ToInt32(UnitMemory(12), 16) <> 0 Then
                         Call ControlPannel_01_01.SetupNextUnit(NewAddress)
                         Call ControlPannel_01_01.GetData()
                         UnitMemory = DisplayMemory
@@ -792,7 +797,7 @@ try_again:
                         GoTo error_message
                     End If
                 Case Is = "01303163"
-                    If UnitMemory(12) <> 0 Then
+                    If Convert.ToInt32(UnitMemory(12), 16) <> 0 Then
                         Call ControlPannel_01_01.SetupNextUnit(NewAddress)
                         Call ControlPannel_01_01.GetData()
                         UnitMemory = DisplayMemory
@@ -949,9 +954,8 @@ Start_Search_Again:
         'This is the retry line if something fails
         '***************************************************************************************************************************
         RetryCounter = 100
-        ' There are up to 100 passes per round and 10 rounds. After the message, the search starts
-        ' again with fresh counters, so it only leaves through one of the Exit Sub paths further
-        ' down.
+        ' There are up to 100 passes per round and 10 rounds. After the message, Retry starts the
+        ' search again with fresh counters and Cancel ends it.
         USB_Search_Counter = 10
 
 Try_Again:
@@ -964,8 +968,10 @@ Try_Again:
         If RetryCounter < 1 Then
             USB_Search_Counter = USB_Search_Counter - 1
             If USB_Search_Counter < 1 Then
-                MessageBox.Show("Cannot find a QS USB Interface connected to this PC")
-                GoTo Start_Search_Again
+                If MessageBox.Show("Cannot find a QS USB Interface connected to this PC", "Zendarex Systems Ltd.", MessageBoxButtons.RetryCancel, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Retry Then
+                    GoTo Start_Search_Again
+                End If
+                Exit Sub
             End If
             'We get here if the USB interface is not connected
             ComPort.Close()
@@ -1065,13 +1071,15 @@ Try_Again:
                 CommPortString = "COM" & FT_Port_Array(FT_Device_Counter).ToString
                 ComPort.PortName = CommPortString
                 Set_Up_Comms = Comms.OpenComms()
-                ' ESC followed by "?" asks the device to identify itself. The 500 ms wait gives
-                ' the reply time to arrive, and ReadExisting returns only what has arrived by
-                ' then.
-                ComPort.Write(Chr(27) + "?") 'send command
-                Thread.Sleep(500)
-                ReturnedString = ComPort.ReadExisting()
-                FT_Reply_Array(FT_Device_Counter) = ReturnedString
+                If Set_Up_Comms Then
+                    ' ESC followed by "?" asks the device to identify itself. The 500 ms wait gives
+                    ' the reply time to arrive, and ReadExisting returns only what has arrived by
+                    ' then.
+                    ComPort.Write(Chr(27) + "?") 'send command
+                    Thread.Sleep(500)
+                    ReturnedString = ComPort.ReadExisting()
+                    FT_Reply_Array(FT_Device_Counter) = ReturnedString
+                End If
                 ' The port is closed after each probe so that the next device can be probed and
                 ' the final open below starts from a closed port.
                 ComPort.Close()

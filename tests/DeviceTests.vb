@@ -123,6 +123,15 @@ Public Class DeviceTests
                      Assert.Equal(last + 1, p.Relay1DimAddress.Value)
                      Assert.Equal(CInt(last + 1).ToString("X2"), App.Form.DisplayMemory(81))
                  End Sub)
+
+        ' The connected unit decides, also after an image of another type was saved.
+        App.Click(App.Form.DBI02ToolStripMenuItem)
+        App.Save("dimmer.hex")
+        App.Click(App.Form.cmdConnect)
+        last = App.OnUi(Function() p.Relay8DimAddress.Value)
+        App.Click(App.Form.cmdNextUnit)
+        App.OnUi(Sub() Assert.Equal(last + 1, p.Relay1DimAddress.Value))
+        Assert.DoesNotContain(App.Messages, Function(m) m.StartsWith("Connected unit is not combatable"))
     End Sub
 
     <Fact>

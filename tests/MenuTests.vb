@@ -55,15 +55,18 @@ Public Class MenuTests
     <Fact>
     Public Sub ResetFactoryDefaultsAfterYesOnly()
         App.Begin()
-        For Each relay In New Global.MisaNor._8WayTickBox() {App.Form.ControlPannel_02_01._8WayTickBox3, App.Form.ControlPannel_02_06._8WayTickBox3}
-            App.Click(If(relay.Parent.Parent Is App.Form.ControlPannel_02_01, App.Form.LCMToolStripMenuItem, App.Form.LCMD616RelayToolStripMenuItem))
+        Dim f = App.Form
+        For Each model In {(f.LCMToolStripMenuItem, f.ControlPannel_02_01._8WayTickBox3), (f.LCMD616RelayToolStripMenuItem, f.ControlPannel_02_06._8WayTickBox3),
+                           (f.LCMC168RelayWithCurtainControlToolStripMenuItem, f.controlPannel_02_07c._8WayTickBox3)}
+            Dim relay = model.Item2
+            App.Click(model.Item1)
             App.OnUi(Sub() relay.Status = 7)
             App.Click(App.Form.ResetFactoryDefaultsToolStripMenuItem, DialogResult.No)
             App.OnUi(Sub() Assert.Equal(7, relay.Status))
             App.Click(App.Form.ResetFactoryDefaultsToolStripMenuItem, DialogResult.Yes)
             App.OnUi(Sub() Assert.Equal(3, relay.Status))
         Next
-        Assert.Equal(4, App.Messages.Count)
+        Assert.Equal(6, App.Messages.Count)
     End Sub
 
     <Fact>

@@ -58,7 +58,7 @@ Public Class TypeSelectionTests
         Dim path = App.NewFile("none.hex")
         App.Click(App.Form.Menu_SaveToFile, path)
         Assert.Equal({"Save to file failed, unit type not reconised."}, App.Messages)
-        Assert.Empty(IO.File.ReadAllLines(path))
+        Assert.False(IO.File.Exists(path))
     End Sub
 
 End Class
