@@ -128,8 +128,8 @@ Module PercentageToHexConversion
     ''' </summary>
     Public Function ConvertHexToPercentage(ByVal intHex As Integer) As Integer
 
-        ' Only 0 to 86 are listed, so the largest result is 34. Any other value matches no case
-        ' and the function returns the Integer default of 0.
+        ' 0 to 86 are listed and 87 to 256 are computed with the same rounding. Any other value
+        ' matches no case and the function returns the Integer default of 0.
         Select Case intHex
 
             Case 0 : Return 0
@@ -220,6 +220,7 @@ Module PercentageToHexConversion
             Case 84 : Return 33
             Case 85 : Return 33
             Case 86 : Return 34
+            Case 87 To 256 : Return (intHex * 100 + 128) \ 256
 
         End Select
 
