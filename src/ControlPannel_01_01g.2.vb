@@ -1325,6 +1325,7 @@ Partial Public Class ControlPannel_01_01g
                 rbDMX.Visible = True
         End Select
 
+        Return True
     End Function
 
 

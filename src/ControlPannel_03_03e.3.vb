@@ -628,5 +628,6 @@ Partial Public Class ControlPannel_03_03e
         ' is cleared, so that handler runs with updates accepted.
         rb_Plate1.Checked = True
 
+        Return True
     End Function
 End Class

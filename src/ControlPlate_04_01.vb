@@ -59,6 +59,7 @@ Public Class ControlPlate_04_01
         MisaNor.lblDeviceConnected.Text = "Connected"
         MisaNor.lblDeviceType.Text = "Device Type: Switching System Plate"
         MisaNor.lblDeviceVersion.Text = "Version: PLCP_04_01"
+        Return True
     End Function
 
 
