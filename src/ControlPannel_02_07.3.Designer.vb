@@ -1,4 +1,0 @@
-Partial Class ControlPannel_02_07
-    Inherits System.Windows.Forms.UserControl
-
-End Class
