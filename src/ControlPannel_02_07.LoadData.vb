@@ -8,7 +8,7 @@ Partial Public Class ControlPannel_02_07
     Public Function LoadData(ByVal Data() As String) As Boolean
         Dim s As String
         Dim intDatumA
-        Dim intDatumMaximumDuckAddress
+        Dim intDatumMaximumBankAddress
         Dim intDatum2 As Integer
         Dim strMotorDriveString As String
         Dim intMotorDriveSpeedA As Integer
@@ -41,7 +41,7 @@ Partial Public Class ControlPannel_02_07
         'for everything else, followed by output 1 actions
         '
         intDatumA = Convert.ToInt32(Data(16), 16) - 1     'high byte destination address MSB
-        intDatumMaximumDuckAddress = Relay2BankAddress.Maximum
+        intDatumMaximumBankAddress = Relay2BankAddress.Maximum
 
 
         ' Bank addresses are stored one higher than shown, so "05" loads as 4. The equality test

@@ -176,22 +176,22 @@ Partial Public Class ControlPannel_02_07a
         ' Spells the byte out as eight characters, highest bit first, so index 0 is bit 7 and
         ' index 7 is bit 0. "05" becomes "00000101".
         Dim ByteMask As Integer = Convert.ToInt32(Data(56), 16)
-        Dim Willhdrawer_Data As String = ""
-        If ByteMask >= 128 Then Willhdrawer_Data &= "1" : ByteMask -= 128 Else Willhdrawer_Data &= "0"
-        If ByteMask >= 64 Then Willhdrawer_Data &= "1" : ByteMask -= 64 Else Willhdrawer_Data &= "0"
-        If ByteMask >= 32 Then Willhdrawer_Data &= "1" : ByteMask -= 32 Else Willhdrawer_Data &= "0"
-        If ByteMask >= 16 Then Willhdrawer_Data &= "1" : ByteMask -= 16 Else Willhdrawer_Data &= "0"
-        If ByteMask >= 8 Then Willhdrawer_Data &= "1" : ByteMask -= 8 Else Willhdrawer_Data &= "0"
-        If ByteMask >= 4 Then Willhdrawer_Data &= "1" : ByteMask -= 4 Else Willhdrawer_Data &= "0"
-        If ByteMask >= 2 Then Willhdrawer_Data &= "1" : ByteMask -= 2 Else Willhdrawer_Data &= "0"
-        If ByteMask >= 1 Then Willhdrawer_Data &= "1" : ByteMask -= 1 Else Willhdrawer_Data &= "0"
+        Dim CurtainSelectBits As String = ""
+        If ByteMask >= 128 Then CurtainSelectBits &= "1" : ByteMask -= 128 Else CurtainSelectBits &= "0"
+        If ByteMask >= 64 Then CurtainSelectBits &= "1" : ByteMask -= 64 Else CurtainSelectBits &= "0"
+        If ByteMask >= 32 Then CurtainSelectBits &= "1" : ByteMask -= 32 Else CurtainSelectBits &= "0"
+        If ByteMask >= 16 Then CurtainSelectBits &= "1" : ByteMask -= 16 Else CurtainSelectBits &= "0"
+        If ByteMask >= 8 Then CurtainSelectBits &= "1" : ByteMask -= 8 Else CurtainSelectBits &= "0"
+        If ByteMask >= 4 Then CurtainSelectBits &= "1" : ByteMask -= 4 Else CurtainSelectBits &= "0"
+        If ByteMask >= 2 Then CurtainSelectBits &= "1" : ByteMask -= 2 Else CurtainSelectBits &= "0"
+        If ByteMask >= 1 Then CurtainSelectBits &= "1" : ByteMask -= 1 Else CurtainSelectBits &= "0"
 
         ' Curtain A follows bit 1, B bit 3, C bit 5 and D bit 7, and a clear bit ticks the box.
         ' "02" unticks A and ticks B, C and D. The other four bits are not read.
-        If Willhdrawer_Data.Substring(6, 1) = 0 Then chkSelectCurtainA.Checked = True Else chkSelectCurtainA.Checked = False
-        If Willhdrawer_Data.Substring(4, 1) = 0 Then chkSelectCurtainB.Checked = True Else chkSelectCurtainB.Checked = False
-        If Willhdrawer_Data.Substring(2, 1) = 0 Then chkSelectCurtainC.Checked = True Else chkSelectCurtainC.Checked = False
-        If Willhdrawer_Data.Substring(0, 1) = 0 Then chkSelectCurtainD.Checked = True Else chkSelectCurtainD.Checked = False
+        If CurtainSelectBits.Substring(6, 1) = 0 Then chkSelectCurtainA.Checked = True Else chkSelectCurtainA.Checked = False
+        If CurtainSelectBits.Substring(4, 1) = 0 Then chkSelectCurtainB.Checked = True Else chkSelectCurtainB.Checked = False
+        If CurtainSelectBits.Substring(2, 1) = 0 Then chkSelectCurtainC.Checked = True Else chkSelectCurtainC.Checked = False
+        If CurtainSelectBits.Substring(0, 1) = 0 Then chkSelectCurtainD.Checked = True Else chkSelectCurtainD.Checked = False
         Dim HexStringWorkingData As String
         Dim IntWorkingData As Integer
         ' Run time is a 16 bit value divided by 8. Its high byte comes from Data(87) to Data(90)

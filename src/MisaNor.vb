@@ -1152,13 +1152,13 @@ Try_Again:
     End Sub
 
     Private Sub lblDeviceType_TextChanged(sender As Object, e As EventArgs) Handles lblDeviceType.TextChanged
-        Dim bob As String
-        bob = lblDeviceType.Text
+        Dim strDeviceType As String
+        strDeviceType = lblDeviceType.Text
     End Sub
 
     Private Sub cmdNextUnit_VisibleChanged(sender As Object, e As EventArgs) Handles cmdNextUnit.VisibleChanged
         If cmdNextUnit.Visible = False Then
-            Dim bob As Object = 1
+            Dim hidden As Object = 1
         End If
     End Sub
 
@@ -1203,11 +1203,11 @@ Try_Again:
     End Sub
 
     Private Sub cmdWrite_VisibleChanged(sender As Object, e As EventArgs) Handles cmdWrite.VisibleChanged
-        Dim bob
+        Dim strVisible
         If cmdWrite.Visible Then
-            bob = "True"
+            strVisible = "True"
         Else
-            bob = "False"
+            strVisible = "False"
         End If
     End Sub
 
