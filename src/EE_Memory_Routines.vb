@@ -55,6 +55,7 @@ parse:
         intChecksum = intDataLength  ' Start computing the checksum
         strData = strData.Substring(2)  ' Move ahead 2 characters
 
+        ' A record cut short, or a pair that is not hex, ends the decode with False.
         Try
             intDataOffset = Convert.ToInt32(strData.Substring(0, 4), 16)  ' Convert the EE Address location
             intChecksum += Convert.ToInt32(strData.Substring(0, 2), 16)  ' Add to checksum
@@ -64,35 +65,29 @@ parse:
             strRecordType = strData.Substring(0, 2)
             intChecksum += Convert.ToInt32(strData.Substring(0, 2), 16) ' Add to checksum
             strData = strData.Substring(2)  ' Move ahead 2 characters
-        Catch ex As ArgumentException
-            Return False
-        Catch ex As FormatException
-            Return False
-        End Try
 
-        ' ---------------------------------------------------------------------------------
-        ' end of first 11 characters.  Now convert data to array.  Variable a will be the
-        ' array index for the EE data.
-        ' ---------------------------------------------------------------------------------
+            ' ---------------------------------------------------------------------------------
+            ' end of first 11 characters.  Now convert data to array.  Variable a will be the
+            ' array index for the EE data.
+            ' ---------------------------------------------------------------------------------
 
-        Select Case strRecordType
-            Case "00"
-                ' Record type is data
-            Case Else
-                ' No other record types are support because we only use one 16 byte block
-                ' o end characters of ":00000001FF" are typically found and these will be
-                ' skipped.
-                If strData.Contains("FF") Then  ' Make sure end characters are there.
-                    ' Only this branch commits the decoded data, so a failure on any earlier
-                    ' record keeps the previous memory.
-                    MisaNor.UnitMemory = strTempMemory
-                    Return True
-                Else
-                    Return False
-                End If
-        End Select
+            Select Case strRecordType
+                Case "00"
+                    ' Record type is data
+                Case Else
+                    ' No other record types are support because we only use one 16 byte block
+                    ' o end characters of ":00000001FF" are typically found and these will be
+                    ' skipped.
+                    If strData.Contains("FF") Then  ' Make sure end characters are there.
+                        ' Only this branch commits the decoded data, so a failure on any earlier
+                        ' record keeps the previous memory.
+                        MisaNor.UnitMemory = strTempMemory
+                        Return True
+                    Else
+                        Return False
+                    End If
+            End Select
 
-        Try
             For u = 0 To intDataLength - 1
 
                 objTemp = strData.Substring(0, 2)
@@ -101,17 +96,11 @@ parse:
                 intChecksum += Convert.ToInt32(CStr(objTemp), 16)  ' Keep running tally of checksum
                 strData = strData.Substring(2)  ' Move ahead 2 characters
             Next
-        Catch ex As ArgumentException
-            Return False
-        Catch ex As FormatException
-            Return False
-        End Try
 
-        ' ---------------------------------------------------------------------------------
-        ' end of conversion of data record to array.  Next step is to validate the checksum
-        ' ---------------------------------------------------------------------------------
+            ' ---------------------------------------------------------------------------------
+            ' end of conversion of data record to array.  Next step is to validate the checksum
+            ' ---------------------------------------------------------------------------------
 
-        Try
             objTemp = ((256 - (intChecksum Mod 256)) Mod 256) - Convert.ToInt32(strData.Substring(0, 2), 16)
             strData = strData.Substring(2)  ' Move ahead 2 characters
         Catch ex As ArgumentException
